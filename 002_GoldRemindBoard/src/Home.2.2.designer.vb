@@ -1,0 +1,4 @@
+Partial Class Home
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+End Class
