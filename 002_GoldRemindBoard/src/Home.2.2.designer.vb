@@ -1,4 +1,0 @@
-Partial Class Home
-    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
-
-End Class
