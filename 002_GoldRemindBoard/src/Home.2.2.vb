@@ -86,6 +86,7 @@ Partial Public Class Home
     End Sub
 
     Private Sub KryptonButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        myGoldMenuButton.Checked = ButtonCheckState.Checked
         Form2.ShowDialog()
     End Sub
 
@@ -347,39 +348,46 @@ Partial Public Class Home
         Me.Close()
     End Sub
 
-    Private Sub raldaTroKontextMenu_Opening(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles raldaTroKontextMenu.Opening
+    Private Sub raldaTroKontextMenu_Opening(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles myGoldKontextMenu.Opening
     End Sub
 
     Private Sub cmiRozšířeníNaPlochu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmiRozšířeníNaPlochu.Click
         InternCommand = "Rozšíření"
+        myGoldMenuButton.Checked = ButtonCheckState.Checked
         Form2.ShowDialog()
     End Sub
     Private Sub cmiAktivace_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmiAktivace.Click
         InternCommand = "Aktivace"
+        myGoldMenuButton.Checked = ButtonCheckState.Checked
         ProgramForm.ShowDialog()
     End Sub
 
     Private Sub cmiAktualizace_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmiAktualizace.Click
         InternCommand = "Aktualizace"
+        myGoldMenuButton.Checked = ButtonCheckState.Checked
         ProgramForm.ShowDialog()
     End Sub
 
     Private Sub cmiMožnostiOkna_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmiMožnostiOkna.Click
         InternCommand = "Možnosti okna"
+        myGoldMenuButton.Checked = ButtonCheckState.Checked
         ProgramForm.ShowDialog()
     End Sub
 
     Private Sub cmiOProgramu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmiOProgramu.Click
         InternCommand = "O programu"
+        myGoldMenuButton.Checked = ButtonCheckState.Checked
         ProgramForm.ShowDialog()
     End Sub
 
 
     Private Sub KryptonContextMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmiZvýrazněníUpomínek.Click
         InternCommand = "Zvýraznit"
+        myGoldMenuButton.Checked = ButtonCheckState.Checked
         Form2.ShowDialog()
     End Sub
 
+    'Odložit upomínku
     Private Sub KryptonButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton1.Click
         If iniRemind.ReadString(lblUpomínka.Text, "Label", "y76i") = "y76i" Then
             KryptonMessageBox.Show("Nejprve vyberte upomínku, kterou chcete odložit", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -419,13 +427,14 @@ Partial Public Class Home
 
     Private Sub cmiSvátky_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmiSvátky.Click
         InternCommand = "Svátky"
+        myGoldMenuButton.Checked = ButtonCheckState.Checked
         Form2.ShowDialog()
     End Sub
 #End Region
 
 #Region "Loading svátky"
     Private Sub timLoadSvátky_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timLoadSvátky.Tick
-
+        'Načtení svátků
         lbSvátky.Items.Clear()
 
         ' Builds today's key as MMDD with leading zeros, so 5 March gives "0305".
@@ -466,6 +475,7 @@ Partial Public Class Home
         ' The first item equal to today's key is removed, and its index becomes the selector
         ' value.
         For counter = 0 To lbSvátky.Items.Count - 1
+            'Vyhodit aktuální den z dílčího seznamu
             If lbSvátky.Items(counter) = hledat Then
                 Dim pocitadlo As Integer = counter
                 lbSvátky.Items.RemoveAt(counter)

@@ -9,6 +9,7 @@ Partial Public Class Home
     ''' focus loss.
     ''' </summary>
     Private Sub Form1_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Deactivate
+        ' The HideToSysTray setting is read as text and converted to Boolean.
         ' The hide only happens while the window is minimized and the HideToSysTray setting is
         ' true, so losing focus to another window never hides it. CBool accepts "True" or "False"
         ' in any letter case, or a number where 0 is false and anything else is true. Any other

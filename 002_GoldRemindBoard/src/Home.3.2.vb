@@ -18,6 +18,7 @@ Partial Public Class Home
                 lblSvTyp.Text = "-"
             End If
 
+            'rozsvítit/zhasnout upomínku
             ' CDate reads the "dd.mm." label plus the current year, so this depends on the current
             ' culture accepting day-first dotted dates.
             tempDate.Value = CDate(KryptonLabel12.Text & Now.Year)
@@ -76,11 +77,12 @@ Partial Public Class Home
 
     Private Sub ButtonSpecHeaderGroup5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSpecHeaderGroup5.Click
         InternCommand = "Svátky"
+        myGoldMenuButton.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Checked
         form2.ShowDialog()
     End Sub
 
     Private Sub KryptonButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton4.Click
-
+        HbtnAktivace_Click(Nothing, Nothing)
     End Sub
 
     Private Sub ButtonSpecAny2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSpecAny2.Click

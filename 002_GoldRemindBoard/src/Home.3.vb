@@ -121,266 +121,92 @@ Partial Public Class Home
         Me.WindowState = FormWindowState.Normal
     End Sub
 
-    Sub zápsiJumplistu()
-        Try
-            MYjumplist = Microsoft.WindowsAPICodePack.Taskbar.JumpList.CreateJumpList()
-            MYjumplist.ClearAllUserTasks()
-
-            Dim category1 As JumpListCustomCategory = New JumpListCustomCategory("Úkoly")
-            Dim categorynejoblíbenější As JumpListCustomCategory = New JumpListCustomCategory("Nejoblíbenější poznámka")
-            Dim categoryonline As JumpListCustomCategory = New JumpListCustomCategory("Online")
-
-            If ini.ReadString("JumpList", "Item1Name", "") <> "" And My.Computer.FileSystem.FileExists(ini.ReadString("JumpList", "Item1Path", "")) Then
-                Dim task4 As JumpListLink = New JumpListLink(System.Reflection.Assembly.GetExecutingAssembly().Location, Me.Text)
-                task4.Title = ini.ReadString("JumpList", "Item1Name", "")
-                task4.Arguments = """" & ini.ReadString("JumpList", "Item1Path", "") & """"
-                categorynejoblíbenější.AddJumpListItems(task4)
-                MYjumplist.AddCustomCategories(categorynejoblíbenější)
-            End If
-
-            Dim task1 As JumpListLink = New JumpListLink(System.Reflection.Assembly.GetExecutingAssembly().Location, Me.Text)
-            task1.Title = "Aktivovat program"
-            task1.Arguments = "actme"
-            category1.AddJumpListItems(task1)
-            Dim task2 As JumpListLink = New JumpListLink(System.Reflection.Assembly.GetExecutingAssembly().Location, Me.Text)
-            task2.Title = "Zálohování poznámek"
-            task2.Arguments = "backup"
-            category1.AddJumpListItems(task2)
-            Dim task3 As JumpListLink = New JumpListLink(System.Reflection.Assembly.GetExecutingAssembly().Location, Me.Text)
-            task3.Title = "Manažer poznámek"
-            task3.Arguments = "manager"
-            category1.AddJumpListItems(task3)
-            MYjumplist.AddCustomCategories(category1)
-
-            categoryonline.AddJumpListItems(New JumpListLink("http:\\remindboard.example", "Navštívit web programu"))
-            MYjumplist.AddCustomCategories(categoryonline)
-            MYjumplist.Refresh()
-
-        Catch ex As Exception
-        End Try
-    End Sub
-
-    Private Sub timNeaktivováno_Tick(sender As Object, e As EventArgs) Handles timNeaktivováno.Tick
-        HbtnNeaktivováno.Text = "Neaktivováno, počkejte prosím..." & neaktivovanéZdržení
-        neaktivovanéZdržení -= 1
-        If neaktivovanéZdržení = -1 Then
-            timNeaktivováno.Enabled = False
-            HbtnNeaktivováno.Visible = False
-            HbtnAktivace.Visible = True
-            KryptonGroup1.Visible = False
-        Else
-            HbtnNeaktivováno.Visible = True
-            KryptonGroup1.Dock = DockStyle.Fill
-            KryptonGroup1.Visible = True
-        End If
-    End Sub
-
-    Private Sub KryptonButton3_Click(sender As Object, e As EventArgs)
-        raldaTroMenuButton.Checked = ButtonCheckState.Checked
-        form2.ShowDialog()
-    End Sub
-
-    Private Sub lblUpomínka_TextChanged(sender As Object, e As EventArgs) Handles lblUpomínka.TextChanged
-        lblPopis.Text = "Popis: " & iniRemind.ReadString(lblUpomínka.Text, "Label", "")
-        lblPlánováno.Text = "Plánováno na: " & iniRemind.ReadString(lblUpomínka.Text, "Date", "")
-        lblVytvořeno.Text = "Vytvořeno: " & iniRemind.ReadString(lblUpomínka.Text, "Create", "")
-        lblStav.Text = "Stav: " & iniRemind.ReadString(lblUpomínka.Text, "State", "")
-        If lblStav.Text = "Stav: " And lblUpomínka.Text <> "Název upomínky" Then lblStav.Text = "Stav: Nezadáno"
-        lblPeriod.Text = "Perioda: " & iniRemind.ReadString(lblUpomínka.Text, "PeriodD", "0") & "D/" & iniRemind.ReadString(lblUpomínka.Text, "PeriodM", "0") & "M"
-        Dim prity As String = iniRemind.ReadString(lblUpomínka.Text, "Priority", "Nezadáno")
-        If prity = "Nezadáno" Then
-            PictureBox1.Image = My.Resources.pri_neni
-        ElseIf prity = "Nízká" Then
-            PictureBox1.Image = My.Resources.pri_nizka
-        ElseIf prity = "Normální" Then
-            PictureBox1.Image = My.Resources.pri_normalni
-        ElseIf prity = "Vysoká" Then
-            PictureBox1.Image = My.Resources.pri_vysoka
-        ElseIf prity = "Nejvyšší" Then
-            PictureBox1.Image = My.Resources.pri_nejvyssi
-        ElseIf prity = "Žádná" Then
-            PictureBox1.Image = My.Resources.pri_zadna
-        End If
-    End Sub
-
-    Private Sub ButtonSpecHeaderGroup1_Click(sender As Object, e As EventArgs) Handles ButtonSpecHeaderGroup1.Click
-        If iniRemind.ReadString(lblUpomínka.Text, "Label", "y76i") = "y76i" Then
-            KryptonMessageBox.Show("Nejprve vyberte upomínku, kterou chcete upravit", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-        Else
-            tbEditNázev.Text = lblUpomínka.Text
-            tbEditPopis.Text = iniRemind.ReadString(lblUpomínka.Text, "Label", "")
-            tbEditPlán.Value = iniRemind.ReadString(lblUpomínka.Text, "Date", "")
-            tbEditPriorita.Text = iniRemind.ReadString(lblUpomínka.Text, "Priority", "")
-            tbeditvytvořeno.Text = iniRemind.ReadString(lblUpomínka.Text, "Create", "")
-            tbEditStav.Text = iniRemind.ReadString(lblUpomínka.Text, "State", "")
-            numPerDen.Text = iniRemind.ReadInteger(lblUpomínka.Text, "PeriodD", 0)
-            numPerMon.Text = iniRemind.ReadInteger(lblUpomínka.Text, "PeriodM", 0)
-            HbtnUložit.Style = PaletteButtonStyle.Inherit
-            lblEditLast.Text = lblUpomínka.Text
-        End If
-    End Sub
-
-    Private Sub lblUpomínka_Paint(sender As Object, e As PaintEventArgs) Handles lblUpomínka.Paint
-
-    End Sub
-
-    Private Sub ButtonSpecHeaderGroup3_Click(sender As Object, e As EventArgs) Handles HbtnUložit.Click
-
-        If iniRemind.GetSectionNames.Count > 24 Then
-            KryptonMessageBox.Show("24 upomínek je aktivních, další není možné uložit", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            Exit Sub
-        End If
-        Dim LetMeSaveIt As Boolean = True
-        If iniRemind.ReadString(tbEditNázev.Text, "Create", "není") <> "není" Then
-            If tbEditNázev.Text = lblEditLast.Text Then
-                'saved
-            Else
-                If KryptonMessageBox.Show("Upomínka s tímto názvem již existuje. Chcete jí přepsat?", Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then
-                    LetMeSaveIt = False
-                    Exit Sub
-                End If
-            End If
-        ElseIf lblEditLast.Text = "Saved" Then
-
-        ElseIf tbEditNázev.Text <> lblEditLast.Text Then
-            TaskNahradit.ShowDialog()
-            Exit Sub
-        End If
-
-        If tbEditNázev.Text.Length < 4 Then
-            KryptonMessageBox.Show("Název upomínky je příliž krátký", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            LetMeSaveIt = False
-        End If
-
-        If LetMeSaveIt Then
-            iniRemind.Write(tbEditNázev.Text, "Label", tbEditPopis.Text)
-            iniRemind.Write(tbEditNázev.Text, "Date", tbEditPlán.Text)
-            iniRemind.Write(tbEditNázev.Text, "Priority", tbEditPriorita.Text)
-            iniRemind.Write(tbEditNázev.Text, "PeriodD", numPerDen.Value)
-            iniRemind.Write(tbEditNázev.Text, "PeriodM", numPerMon.Value)
-            If tbeditvytvořeno.Text = "-?-" Then
-                iniRemind.Write(tbEditNázev.Text, "Create", Today)
-            Else
-                iniRemind.Write(tbEditNázev.Text, "Create", tbeditvytvořeno.Text)
-            End If
-            iniRemind.Write(tbEditNázev.Text, "State", tbEditStav.Text)
-            tbEditNázev.Text = ""
-            tbEditPopis.Text = ""
-            tbEditPlán.Value = Today
-            tbEditPriorita.Text = "Nezadáno"
-            tbeditvytvořeno.Text = ""
-            tbEditStav.Text = "Nezadáno"
-            lblEditLast.Text = "Saved"
-            HbtnUložit.Style = PaletteButtonStyle.Inherit
-            ReminderBoardCreator()
-            lblUpomínka_TextChanged(Nothing, Nothing)
-            KryptonMessageBox.Show("Uloženo", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
-        End If
-
-    End Sub
-
-    Private Sub tbEditNázev_TextChanged(sender As Object, e As EventArgs) Handles tbEditNázev.TextChanged
-        HbtnUložit.Style = PaletteButtonStyle.FormClose
-    End Sub
-
-    Private Sub tbEditPopis_TextChanged(sender As Object, e As EventArgs) Handles tbEditPopis.TextChanged
-        HbtnUložit.Style = PaletteButtonStyle.FormClose
-    End Sub
-
-    Private Sub tbEditPlán_ValueChanged(sender As Object, e As EventArgs) Handles tbEditPlán.ValueChanged
-        HbtnUložit.Style = PaletteButtonStyle.FormClose
-    End Sub
-
-    Private Sub tbEditPriorita_SelectedIndexChanged(sender As Object, e As EventArgs) Handles tbEditPriorita.SelectedIndexChanged
-        HbtnUložit.Style = PaletteButtonStyle.FormClose
-    End Sub
-
-    Private Sub tbEditStav_SelectedIndexChanged(sender As Object, e As EventArgs) Handles tbEditStav.SelectedIndexChanged
-        HbtnUložit.Style = PaletteButtonStyle.FormClose
-    End Sub
-
-    Private Sub KryptonTaskDialogCommand1_Execute(sender As Object, e As EventArgs) Handles KryptonTaskDialogCommand1.Execute
-        Dim LetMeSaveIt As Boolean = True
-        If tbEditNázev.Text.Length < 4 Then
-            KryptonMessageBox.Show("Název upomínky je příliž krátký", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            LetMeSaveIt = False
-        End If
-
-        If LetMeSaveIt Then
-            iniRemind.Write(tbEditNázev.Text, "Label", tbEditPopis.Text)
-            iniRemind.Write(tbEditNázev.Text, "Date", tbEditPlán.Text)
-            iniRemind.Write(tbEditNázev.Text, "Priority", tbEditPriorita.Text)
-            iniRemind.Write(tbEditNázev.Text, "Create", tbeditvytvořeno.Text)
-            iniRemind.Write(tbEditNázev.Text, "State", tbEditStav.Text)
-            iniRemind.DeleteSection(lblEditLast.Text)
-            tbEditNázev.Text = ""
-            tbEditPopis.Text = ""
-            tbEditPlán.Value = Today
-            tbEditPriorita.Text = "Nezadáno"
-            tbeditvytvořeno.Text = ""
-            tbEditStav.Text = "Nezadáno"
-            lblEditLast.Text = "Saved"
-            HbtnUložit.Style = PaletteButtonStyle.Inherit
-            ReminderBoardCreator()
-            KryptonMessageBox.Show("Uloženo", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
-        End If
-    End Sub
-
-    Private Sub KryptonTaskDialogCommand2_Execute(sender As Object, e As EventArgs) Handles KryptonTaskDialogCommand2.Execute
-        Dim LetMeSaveIt As Boolean = True
-        If tbEditNázev.Text.Length < 4 Then
-            KryptonMessageBox.Show("Název upomínky je příliž krátký", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            LetMeSaveIt = False
-        End If
-
-        If LetMeSaveIt Then
-            iniRemind.Write(tbEditNázev.Text, "Label", tbEditPopis.Text)
-            iniRemind.Write(tbEditNázev.Text, "Date", tbEditPlán.Text)
-            iniRemind.Write(tbEditNázev.Text, "Priority", tbEditPriorita.Text)
-            iniRemind.Write(tbEditNázev.Text, "Create", tbeditvytvořeno.Text)
-            iniRemind.Write(tbEditNázev.Text, "State", tbEditStav.Text)
-            tbEditNázev.Text = ""
-            tbEditPopis.Text = ""
-            tbEditPlán.Value = Today
-            tbEditPriorita.Text = "Nezadáno"
-            tbeditvytvořeno.Text = ""
-            tbEditStav.Text = "Nezadáno"
-            lblEditLast.Text = "Saved"
-            HbtnUložit.Style = PaletteButtonStyle.Inherit
-            ReminderBoardCreator()
-            KryptonMessageBox.Show("Uloženo", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
-        End If
-    End Sub
-
-    Private Sub ButtonSpecHeaderGroup3_Click_1(sender As Object, e As EventArgs) Handles ButtonSpecHeaderGroup3.Click
-        If iniRemind.ReadString(lblUpomínka.Text, "Label", "y76i") = "y76i" Then
-            KryptonMessageBox.Show("Nejprve vyberte upomínku, kterou chcete smazat", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-        Else
-            If KryptonMessageBox.Show("Opravdu chcete odstranit zvolenou upomínku?", Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
-                iniRemind.DeleteSection(lblUpomínka.Text)
-                ReminderBoardCreator()
-                lblUpomínka.Text = "Název upomínky"
-                lblPopis.Text = "Popis: "
-                lblPlánováno.Text = "Plánováno na: "
-                lblVytvořeno.Text = "Vytvořeno: "
-                lblStav.Text = "Stav: "
-                lblPeriod.Text = "Perioda: "
-                PictureBox1.Image = My.Resources.pri_neni
-                KryptonMessageBox.Show("Upomínka smazána", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
-            End If
-        End If
-    End Sub
-
-    Private Sub ButtonSpecHeaderGroup4_Click(sender As Object, e As EventArgs) Handles ButtonSpecHeaderGroup4.Click
+    ''' <summary>
+    ''' Once Home shows: the board is built, the jump list filled, the update and activation checks
+    ''' start, and the jump list's "actme" opens the activation.
+    ''' </summary>
+    Private Sub Home_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         ReminderBoardCreator()
+        zápsiJumplistu()
+        bgwAktualizaceAktivac.RunWorkerAsync()
+        If CommandInputArg = "actme" Then HbtnAktivace_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub cmiZavřítProgram_Click(sender As Object, e As EventArgs) Handles cmiZavřítProgram.Click
-        Me.Close()
+    'Vytvoření tabule upomínek
+    ''' <summary>
+    ''' Lists every section of data.ini on the board, one panel a reminder in date order. The sorted
+    ''' templistbox1 orders them by a "yyyyMMdd " prefix; with [General] Sep an item of today's date
+    ''' alone stands before today's reminders. Panels left over are hidden.
+    ''' </summary>
+    Public Sub ReminderBoardCreator()
+        templistbox1.Items.Clear()
+        For Each název As String In iniRemind.GetSectionNames
+            Dim datum As Date = Date.MaxValue
+            Try
+                datum = CDate(iniRemind.ReadString(název, "Date", ""))
+            Catch ex As Exception
+            End Try
+            templistbox1.Items.Add(datum.ToString("yyyyMMdd") & " " & název)
+        Next
+        KryptonHeaderGroup1.ValuesSecondary.Heading = "Počet aktivních upomínek: " & templistbox1.Items.Count
+        If ini.ReadBoolean("General", "Sep", True) Then templistbox1.Items.Add(Today.ToString("yyyyMMdd") & " ")
+
+        Dim panely As Panel() = {gp001, Panel1, Panel2, Panel3, Panel4, Panel5, Panel6, Panel7, Panel8, Panel9, Panel10, Panel11, Panel12, Panel13, Panel14, Panel15, Panel16, Panel17, Panel18, Panel19, Panel20, Panel21, Panel22, Panel23, Panel24}
+        For i As Integer = 0 To panely.Length - 1
+            Dim panel As Panel = panely(i)
+            panel.Controls.Clear()
+            RemoveHandler panel.Click, AddressOf Panel_Click
+            panel.Visible = i < templistbox1.Items.Count
+            If Not panel.Visible Then Continue For
+            Dim název As String = templistbox1.Items(i).ToString.Remove(0, 9)
+            panel.Tag = název
+            panel.BackgroundImage = Nothing
+            Dim lblNázev As New ComponentFactory.Krypton.Toolkit.KryptonLabel With {.Dock = DockStyle.Fill, .AutoSize = False, .Text = název, .TextAlign = ContentAlignment.MiddleLeft, .ImageAlign = ContentAlignment.MiddleLeft, .BackColor = Color.Transparent}
+            Dim lblDatum As New ComponentFactory.Krypton.Toolkit.KryptonLabel With {.Dock = DockStyle.Right, .AutoSize = False, .Width = 90, .TextAlign = ContentAlignment.MiddleRight, .BackColor = Color.Transparent}
+            If název = "" Then
+                'Oddělovač s dnešním datem
+                lblDatum.Text = Today.ToShortDateString
+            Else
+                lblDatum.Text = iniRemind.ReadString(název, "Date", "")
+                lblNázev.Image = PrioritaIkona(iniRemind.ReadString(název, "Priority", ""))
+                lblNázev.Padding = New Padding(20, 0, 0, 0)
+                Dim progress As String = iniRemind.ReadString(název, "Progress", "")
+                If progress <> "" Then panel.BackgroundImage = My.Resources.ResourceManager.GetObject("_2_" & progress)
+                If templistbox1.Items(i).ToString.StartsWith(Today.ToString("yyyyMMdd")) Then
+                    Dim dnes As New PictureBox With {.Dock = DockStyle.Left, .Width = 24, .SizeMode = PictureBoxSizeMode.CenterImage, .BackColor = Color.Transparent}
+                    dnes.Image = My.Resources.ResourceManager.GetObject("iko_dnes" & ini.ReadString("General", "Ico", "no1").Substring(2))
+                    panel.Controls.Add(dnes)
+                    AddHandler dnes.Click, AddressOf Panel_Click
+                End If
+                AddHandler panel.Click, AddressOf Panel_Click
+                AddHandler lblNázev.Click, AddressOf Panel_Click
+                AddHandler lblDatum.Click, AddressOf Panel_Click
+            End If
+            panel.Controls.Add(lblDatum)
+            panel.Controls.Add(lblNázev)
+            lblNázev.BringToFront()
+        Next
     End Sub
 
-    Private Sub raldaTroKontextMenu_Opening(sender As Object, e As CancelEventArgs) Handles raldaTroKontextMenu.Opening
-    End Sub
+    ''' <summary>The priority icon of a reminder, as the desktop widget shows it.</summary>
+    Private Function PrioritaIkona(ByVal priorita As String) As Image
+        Select Case priorita
+            Case "Nízká" : Return My.Resources.iko_niz
+            Case "Normální" : Return My.Resources.iko_nor
+            Case "Vysoká" : Return My.Resources.iko_vys
+            Case "Nejvyšší" : Return My.Resources.iko_nej
+            Case "Žádná" : Return My.Resources.iko_zad
+            Case Else : Return My.Resources.iko_nen
+        End Select
+    End Function
 
+    ''' <summary>Picks the reminder of the panel clicked; lblUpomínka_TextChanged fills its details.</summary>
+    Private Sub Panel_Click(sender As Object, e As EventArgs)
+        Dim ovladač As Control = sender
+        While TypeOf ovladač.Tag IsNot String
+            ovladač = ovladač.Parent
+        End While
+        lblUpomínka.Text = ovladač.Tag
+    End Sub
 
 End Class

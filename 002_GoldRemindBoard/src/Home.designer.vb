@@ -1255,7 +1255,6 @@ Partial Class Home
         '
         'HbtnAktualNelze
         '
-        Me.HbtnAktualNelze.Enabled = ComponentFactory.Krypton.Toolkit.ButtonEnabled.[False]
         Me.HbtnAktualNelze.Image = CType(resources.GetObject("HbtnAktualNelze.Image"), System.Drawing.Image)
         Me.HbtnAktualNelze.Style = ComponentFactory.Krypton.Toolkit.PaletteButtonStyle.ButtonCustom1
         Me.HbtnAktualNelze.Text = "Aktualizace"

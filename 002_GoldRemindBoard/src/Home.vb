@@ -8,6 +8,11 @@ Imports System.Data.SqlTypes
 Imports System.Drawing.Drawing2D
 Imports System.Security.Cryptography
 Imports Gold_RemindBoard.workIni
+Imports ComponentFactory, ComponentFactory.Krypton
+Imports ComponentFactory.Krypton.Toolkit
+Imports System.ComponentModel
+Imports Microsoft.WindowsAPICodePack
+Imports Microsoft.WindowsAPICodePack.Shell
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Home
@@ -73,16 +78,29 @@ Partial Class Home
     Friend WithEvents KryptonLabel13 As ComponentFactory.Krypton.Toolkit.KryptonLabel
     Friend WithEvents KryptonGroup1 As ComponentFactory.Krypton.Toolkit.KryptonGroup
     Friend WithEvents KryptonLabel14 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents ButtonSpecAny2 As ComponentFactory.Krypton.Toolkit.ButtonSpecAny
+    Friend WithEvents KryptonGroup2 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents KryptonButton4 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents tempOdložení As ComponentFactory.Krypton.Toolkit.KryptonLabel
 
     ''' <summary>
+    ''' My.Application.Info.DirectoryPath has no trailing separator, so the backslash is added here.
     ''' The trailing backslash lets callers append a bare file name. The ini paths below build their
     ''' own separator instead of using this.
     ''' </summary>
     Public apppath As String = My.Application.Info.DirectoryPath & "\"
+    ''' <summary>
+    ''' Field initializers run when Home is constructed, before InitializeComponent. The ini reader
+    ''' therefore exists before any control does, and its file lives beside the executable rather
+    ''' than in a per-user folder.
+    ''' </summary>
     Public ini As New IniReader(My.Application.Info.DirectoryPath & "\set.ini")
-    Public pcverze As String = "2.0"
-    Public actPointPage As String = "http://www.blueboard.cz/dcounter.php?hid=YOUR_COUNTER_ID&down=true&url=http://downloads.example/aktivace/GRB_20"
-    Public oznaceniprogramu As String = "7120"
+    ''' <summary>
+    ''' The local version is held as text, not as a number.
+    ''' </summary>
+    Public pcverze As String = "2.3"
+    Public actPointPage As String = "http://www.blueboard.cz/dcounter.php?hid=YOUR_COUNTER_ID&down=true&url=http://activation.example/aktivace/GRB_23"
+    Public oznaceniprogramu As String = "7123"
     Public netverze As String
     ''' <summary>
     ''' The initial value is True, so anything read before it is changed sees the program as
@@ -127,6 +145,8 @@ Partial Class Home
     Private iniS As New IniReader(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\dataS.ini")
 
     ''' <summary>
+    ''' InitializeComponent must run before any control field is used. Until then every WithEvents
+    ''' control field is Nothing.
     ''' By the time this body runs, the field initializers above have already built the ini readers
     ''' and the browser. Controls exist only after InitializeComponent, so no control may be touched
     ''' before that call.
@@ -140,7 +160,8 @@ Partial Class Home
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         ' Finally makes the base form dispose its handle and child controls even if disposing the
-        ' component container throws.
+        ' component container throws. Try/Finally makes the base class release the window even if
+        ' disposing the components throws.
         Try
             ' When disposing is False the call comes from the finalizer, and managed objects must
             ' not be touched then. components stays Nothing when the designer adds no non-visual
@@ -149,6 +170,8 @@ Partial Class Home
                 components.Dispose()
             End If
         Finally
+            ' This must run on both the disposing and the finalizer path, so it stays outside the
+            ' If.
             MyBase.Dispose(disposing)
         End Try
     End Sub

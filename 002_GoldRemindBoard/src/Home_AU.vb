@@ -4,16 +4,6 @@ Imports ComponentFactory.Krypton.Toolkit
 Partial Public Class Home
     Inherits KryptonForm
 
-    Private Sub Form1_Deactivate(sender As Object, e As EventArgs) Handles Me.Deactivate
-        ' The HideToSysTray setting is read as text and converted to Boolean. The tray icon is
-        ' shown before the form hides, so the window can still be brought back.
-        If Me.WindowState = FormWindowState.Minimized And ini.ReadString("General", "HideToSysTray", "False") Then
-            niNotify.Visible = True
-            Me.Hide()
-            Me.ShowInTaskbar = False
-        End If
-    End Sub
-    
     Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' Closing is refused while the not-activated button is visible. Nothing is saved in that
         ' case.

@@ -400,6 +400,16 @@ Namespace ComponentFactory.Krypton.Toolkit
             Controls.Add(strip)
         End Sub
 
+        ''' <summary>
+        ''' A position set in Load stays where the handle is made anew (as ShowInTaskbar does under
+        ''' Mono), instead of the system's default position.
+        ''' </summary>
+        Protected Overrides Sub OnLoad(e As EventArgs)
+            Dim before As Point = Location
+            MyBase.OnLoad(e)
+            If Location <> before Then StartPosition = FormStartPosition.Manual
+        End Sub
+
         ''' <summary>Keeps the strip docked first, above whatever fills the rest.</summary>
         Protected Overrides Sub OnControlAdded(e As ControlEventArgs)
             MyBase.OnControlAdded(e)

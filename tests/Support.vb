@@ -1,0 +1,166 @@
+Imports System.IO
+Imports Gold_RemindBoard.My
+
+''' <summary>The files that the programs read beside them, written afresh for each test.</summary>
+Public Module Data
+    ' Making the program's My.Application sets the principal that My.User.Name reads, as at its start.
+    Public ReadOnly Folder As String = MyProject.Application.Info.DirectoryPath
+    Public ReadOnly UserFolder As String = Path.Combine(Folder, MyProject.User.Name.Replace("\"c, "/"c))
+
+    Public Sub Reset()
+        Assert.That(UserFolder, Iz.Not.EqualTo(Folder).And.StartsWith(Folder))
+        File.Delete(Path.Combine(Folder, "set.ini"))
+        If Directory.Exists(UserFolder) Then Directory.Delete(UserFolder, True)
+        Directory.CreateDirectory(UserFolder)
+        File.WriteAllText(Path.Combine(UserFolder, "data.ini"), "")
+    End Sub
+
+    Public Sub SetIni(ByVal text As String)
+        File.WriteAllText(Path.Combine(Folder, "set.ini"), text)
+    End Sub
+
+    Public Sub Reminders(ByVal text As String)
+        File.WriteAllText(Path.Combine(UserFolder, "data.ini"), text)
+    End Sub
+
+    Public Sub Names(ByVal text As String)
+        File.WriteAllText(Path.Combine(UserFolder, "dataS.ini"), text)
+    End Sub
+
+    Public Function Ini(ByVal name As String) As Gold_RemindBoard.workIni.IniReader
+        Return New Gold_RemindBoard.workIni.IniReader(If(name = "set.ini", Path.Combine(Folder, name), Path.Combine(UserFolder, name)))
+    End Function
+
+    ''' <summary>A date as the program writes it, e.g. "24.12.2012".</summary>
+    Public Function Den(ByVal offset As Integer) As String
+        Return Today.AddDays(offset).ToShortDateString()
+    End Function
+End Module
+
+''' <summary>
+''' Answers the modal windows that the programs open, as a user would: each queued answer clicks a
+''' button of that text, or acts on the window. A message box that nobody expects is noted and
+''' closed, so that a test fails instead of hanging.
+''' </summary>
+Public Module Dialogs
+    Public ReadOnly Seen As New List(Of String)
+    Private ReadOnly answers As New Queue(Of Func(Of Form, Boolean))
+    Private WithEvents watcher As New Timer With {.Interval = 40}
+
+    Public Sub Start()
+        Seen.Clear()
+        answers.Clear()
+        watcher.Start()
+    End Sub
+
+    Public Sub Answer(ParamArray buttonTexts As String())
+        For Each buttonText As String In buttonTexts
+            answers.Enqueue(Function(f) ClickButton(f, buttonText))
+        Next
+    End Sub
+
+    ''' <summary>Runs the action on the next window that opens modally with this name.</summary>
+    Public Sub OnDialog(ByVal name As String, ByVal action As Action(Of Form))
+        answers.Enqueue(Function(f)
+                            If f.Name <> name Then Return False
+                            action(f)
+                            Return True
+                        End Function)
+    End Sub
+
+    Private Function IsMessage(ByVal f As Form) As Boolean
+        Return f.GetType().Name = "DialogWindow"
+    End Function
+
+    Private Function TextsOf(ByVal c As Control) As String
+        Dim text As String = ""
+        For Each child As Control In c.Controls
+            If TypeOf child Is Label Then text &= child.Text & " "
+            text &= TextsOf(child)
+        Next
+        Return text
+    End Function
+
+    Private Function ClickButton(ByVal f As Form, ByVal text As String) As Boolean
+        Dim button As Button = FindButton(f, text)
+        If button Is Nothing Then Return False
+        Seen.Add(TextsOf(f).Trim())
+        button.PerformClick()
+        Return True
+    End Function
+
+    Public Function FindButton(ByVal c As Control, ByVal text As String) As Button
+        For Each child As Control In c.Controls
+            If TypeOf child Is Button AndAlso child.Text.StartsWith(text) Then Return child
+            Dim found As Button = FindButton(child, text)
+            If found IsNot Nothing Then Return found
+        Next
+        Return Nothing
+    End Function
+
+    Private Sub watcher_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles watcher.Tick
+        Dim open As New List(Of Form)
+        For Each f As Form In Application.OpenForms
+            If f.Modal AndAlso f.Visible Then open.Add(f)
+        Next
+        For i As Integer = open.Count - 1 To 0 Step -1
+            If answers.Count > 0 AndAlso answers.Peek()(open(i)) Then
+                answers.Dequeue()
+                Return
+            ElseIf answers.Count = 0 AndAlso IsMessage(open(i)) Then
+                Seen.Add("UNEXPECTED: " & TextsOf(open(i)).Trim())
+                open(i).Close()
+                Return
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Lets the window work for a while: timers, events and dialogs.</summary>
+    Public Sub Pump(ByVal milliseconds As Integer)
+        Dim until As Date = Now.AddMilliseconds(milliseconds)
+        While Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(5)
+        End While
+    End Sub
+
+    ''' <summary>Pumps until the condition holds or 20 s pass; returns whether it holds.</summary>
+    Public Function WaitFor(ByVal condition As Func(Of Boolean)) As Boolean
+        Dim until As Date = Now.AddSeconds(20)
+        While Not condition() AndAlso Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(5)
+        End While
+        Return condition()
+    End Function
+
+    ''' <summary>Clicks a control as the mouse does.</summary>
+    Public Sub Click(ByVal control As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+    End Sub
+End Module
+
+''' <summary>Each test starts Home or Form1 on files of its own and closes every window after it.</summary>
+<Apartment(Threading.ApartmentState.STA)>
+Public MustInherit Class WindowTest
+    <SetUp> Public Sub Prepare()
+        Data.Reset()
+        Dialogs.Start()
+    End Sub
+
+    <TearDown> Public Sub CloseWindows()
+        MyProject.Forms.form2 = Nothing
+        MyProject.Forms.ProgramForm = Nothing
+        MyProject.Forms.Home = Nothing
+        Gold_RemindBoard_2_GG.My.MyProject.Forms.Form1 = Nothing
+        Dialogs.Pump(50)
+    End Sub
+
+    ''' <summary>Shows Home as the program starts it, and waits for its start checks.</summary>
+    Protected Function StartHome() As Gold_RemindBoard.Home
+        Dim home = MyProject.Forms.Home
+        home.Show()
+        Assert.That(WaitFor(Function() Not home.bgwAktualizaceAktivac.IsBusy AndAlso (home.HbtnAktualNelze.Visible Or home.HbtnAktualizace.Visible)), "the start checks end")
+        Return home
+    End Function
+End Class
