@@ -144,6 +144,8 @@ End Module
 <Apartment(Threading.ApartmentState.STA)>
 Public MustInherit Class WindowTest
     <SetUp> Public Sub Prepare()
+        ' The program's start gives its thread the user's principal, which My.User.Name reads.
+        Threading.Thread.CurrentPrincipal = New Security.Principal.WindowsPrincipal(Security.Principal.WindowsIdentity.GetCurrent())
         Data.Reset()
         Dialogs.Start()
     End Sub

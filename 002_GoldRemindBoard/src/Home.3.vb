@@ -173,8 +173,10 @@ Partial Public Class Home
                 Dim progress As String = iniRemind.ReadString(název, "Progress", "")
                 If progress <> "" Then panel.BackgroundImage = My.Resources.ResourceManager.GetObject("_2_" & progress)
                 If templistbox1.Items(i).ToString.StartsWith(Today.ToString("yyyyMMdd")) Then
+                    'Ikona dnešní upomínky zvolená ve form2: no1 … no4 je iko_dnes1 … iko_dnes4
                     Dim dnes As New PictureBox With {.Dock = DockStyle.Left, .Width = 24, .SizeMode = PictureBoxSizeMode.CenterImage, .BackColor = Color.Transparent}
-                    dnes.Image = My.Resources.ResourceManager.GetObject("iko_dnes" & ini.ReadString("General", "Ico", "no1").Substring(2))
+                    dnes.Name = "iko_dnes" & ini.ReadString("General", "Ico", "no1").Substring(2)
+                    dnes.Image = My.Resources.ResourceManager.GetObject(dnes.Name)
                     panel.Controls.Add(dnes)
                     AddHandler dnes.Click, AddressOf Panel_Click
                 End If
