@@ -620,8 +620,15 @@ Namespace ComponentFactory.Krypton.Toolkit
         Inherits ListBox
     End Class
 
+    ''' <summary>A number typed in or set as Text is its Value at once.</summary>
     Public Class KryptonNumericUpDown
         Inherits NumericUpDown
+
+        Protected Overrides Sub OnTextChanged(e As EventArgs)
+            MyBase.OnTextChanged(e)
+            Dim typed As Decimal
+            If Decimal.TryParse(Text, typed) AndAlso typed <> Value AndAlso typed >= Minimum AndAlso typed <= Maximum Then Value = typed
+        End Sub
     End Class
 
     Public Class KryptonDateTimePicker
