@@ -143,6 +143,13 @@ End Module
 ''' <summary>Each test starts Home or Form1 on files of its own and closes every window after it.</summary>
 <Apartment(Threading.ApartmentState.STA)>
 Public MustInherit Class WindowTest
+    <OneTimeSetUp> Public Sub PointTheUpdateCheckHere()
+        ' The update server's host is reached through this machine, where UpdateServer may answer.
+        Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:" & UpdatePort)
+    End Sub
+
+    Protected Const UpdatePort As Integer = 8765
+
     <SetUp> Public Sub Prepare()
         ' The program's start gives its thread the user's principal, which My.User.Name reads.
         Threading.Thread.CurrentPrincipal = New Security.Principal.WindowsPrincipal(Security.Principal.WindowsIdentity.GetCurrent())
@@ -156,6 +163,21 @@ Public MustInherit Class WindowTest
         MyProject.Forms.Home = Nothing
         Gold_RemindBoard_2_GG.My.MyProject.Forms.Form1 = Nothing
         Dialogs.Pump(50)
+    End Sub
+
+    ''' <summary>Chooses an item of Home's menu as a user does: the menu button, then the item.</summary>
+    Protected Sub Choose(ByVal home As Gold_RemindBoard.Home, ByVal item As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem)
+        home.ButtonSpecs(0).PerformClick()
+        Dim strip As ContextMenuStrip = home.myGoldKontextMenu.Strip
+        Dim entry = strip.Items.OfType(Of ToolStripMenuItem).First(Function(i) i.Text = item.Text)
+        strip.Close()
+        entry.PerformClick()
+    End Sub
+
+    ''' <summary>Lets the not-activated countdown run out fast, as it does after 60 s.</summary>
+    Protected Sub EndCountdown(ByVal home As Gold_RemindBoard.Home)
+        home.timNeaktivováno.Interval = 1
+        Assert.That(WaitFor(Function() Not home.timNeaktivováno.Enabled), "the countdown ends")
     End Sub
 
     ''' <summary>Shows Home as the program starts it, and waits for its start checks.</summary>
