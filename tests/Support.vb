@@ -46,10 +46,12 @@ Public Module Dialogs
     Public ReadOnly Seen As New List(Of String)
     Private ReadOnly answers As New Queue(Of Func(Of Form, Boolean))
     Private WithEvents watcher As New Timer With {.Interval = 40}
+    Private ReadOnly firstSeen As New Dictionary(Of Form, Date)
 
     Public Sub Start()
         Seen.Clear()
         answers.Clear()
+        firstSeen.Clear()
         watcher.Start()
     End Sub
 
@@ -59,11 +61,14 @@ Public Module Dialogs
         Next
     End Sub
 
-    ''' <summary>Runs the action on the next window that opens modally with this name.</summary>
+    ''' <summary>Runs the action on the next window that opens modally with this name; the action closes it.</summary>
     Public Sub OnDialog(ByVal name As String, ByVal action As Action(Of Form))
         answers.Enqueue(Function(f)
                             If f.Name <> name Then Return False
-                            action(f)
+                            answers.Dequeue()
+                            ' Run from the window's own message loop, not from this timer, so that the
+                            ' dialogs which the action opens are answered too.
+                            f.BeginInvoke(action, f)
                             Return True
                         End Function)
     End Sub
@@ -84,6 +89,7 @@ Public Module Dialogs
     Private Function ClickButton(ByVal f As Form, ByVal text As String) As Boolean
         Dim button As Button = FindButton(f, text)
         If button Is Nothing Then Return False
+        answers.Dequeue()
         Seen.Add(TextsOf(f).Trim())
         button.PerformClick()
         Return True
@@ -104,8 +110,13 @@ Public Module Dialogs
             If f.Modal AndAlso f.Visible Then open.Add(f)
         Next
         For i As Integer = open.Count - 1 To 0 Step -1
+            If Not firstSeen.ContainsKey(open(i)) Then firstSeen(open(i)) = Now
             If answers.Count > 0 AndAlso answers.Peek()(open(i)) Then
-                answers.Dequeue()
+                Return
+            ElseIf Now - firstSeen(open(i)) > TimeSpan.FromSeconds(15) Then
+                Seen.Add("LEFT OPEN: " & open(i).Name & " " & TextsOf(open(i)).Trim())
+                firstSeen(open(i)) = Now
+                open(i).Close()
                 Return
             ElseIf answers.Count = 0 AndAlso IsMessage(open(i)) Then
                 Seen.Add("UNEXPECTED: " & TextsOf(open(i)).Trim())
@@ -173,6 +184,32 @@ Public MustInherit Class WindowTest
         strip.Close()
         entry.PerformClick()
     End Sub
+
+    ''' <summary>The processes of this machine whose command line names the program file.</summary>
+    Protected Function Processes(ByVal program As String) As List(Of Integer)
+        Dim found As New List(Of Integer)
+        For Each folder As String In IO.Directory.GetDirectories("/proc")
+            Dim pid As Integer
+            If Integer.TryParse(IO.Path.GetFileName(folder), pid) AndAlso pid <> Process.GetCurrentProcess().Id Then
+                Try
+                    If IO.File.ReadAllText(folder & "/cmdline").Contains(program) Then found.Add(pid)
+                Catch ex As Exception
+                End Try
+            End If
+        Next
+        Return found
+    End Function
+
+    ''' <summary>Waits for a new process of the program, ends it and says whether one started.</summary>
+    Protected Function StartedAndEnded(ByVal program As String, ByVal before As List(Of Integer)) As Boolean
+        Dim started As Integer = 0
+        WaitFor(Function()
+                    started = Processes(program).Except(before).FirstOrDefault()
+                    Return started <> 0
+                End Function)
+        If started <> 0 Then Process.GetProcessById(started).Kill()
+        Return started <> 0
+    End Function
 
     ''' <summary>Lets the not-activated countdown run out fast, as it does after 60 s.</summary>
     Protected Sub EndCountdown(ByVal home As Gold_RemindBoard.Home)
