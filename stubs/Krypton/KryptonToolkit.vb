@@ -261,7 +261,7 @@ Namespace ComponentFactory.Krypton.Toolkit
         Private _visible As Boolean = True
         Private _enabled As ButtonEnabled = ButtonEnabled.Container
         Public Event Click As EventHandler
-        Public Property ExtraText As String = ""
+        Private _extraText As String = ""
         Public Property ToolTipTitle As String = ""
         Public Property UniqueName As String = ""
         Public Property AllowInheritExtraText As Boolean = True
@@ -287,6 +287,16 @@ Namespace ComponentFactory.Krypton.Toolkit
             End Get
             Set(value As String)
                 _text = value
+                ShowText()
+            End Set
+        End Property
+
+        Public Property ExtraText As String
+            Get
+                Return _extraText
+            End Get
+            Set(value As String)
+                _extraText = value
                 ShowText()
             End Set
         End Property
@@ -331,7 +341,7 @@ Namespace ComponentFactory.Krypton.Toolkit
             End Set
         End Property
 
-        ''' <summary>A button without text or image shows the sign of its Type.</summary>
+        ''' <summary>A button shows its Text and ExtraText; one without text or image shows the sign of its Type.</summary>
         Private Sub ShowText()
             Dim sign As String = ""
             Select Case _type
@@ -341,7 +351,8 @@ Namespace ComponentFactory.Krypton.Toolkit
                 Case PaletteButtonSpecStyle.FormClose : sign = "×"
                 Case PaletteButtonSpecStyle.PendantMin : sign = "_"
             End Select
-            Button.Text = If(_text <> "" OrElse Button.Image IsNot Nothing, _text, sign)
+            Dim shown As String = (_text & " " & _extraText).Trim()
+            Button.Text = If(shown <> "" OrElse Button.Image IsNot Nothing, shown, sign)
         End Sub
     End Class
 
@@ -406,8 +417,32 @@ Namespace ComponentFactory.Krypton.Toolkit
         ''' </summary>
         Protected Overrides Sub OnLoad(e As EventArgs)
             Dim before As Point = Location
+            loading = True
             MyBase.OnLoad(e)
+            loading = False
             If Location <> before Then StartPosition = FormStartPosition.Manual
+        End Sub
+
+        Private loading As Boolean
+        Private taskbarPending As Boolean?
+
+        ''' <summary>
+        ''' Under Mono, a change made while the form loads would make its handle anew and leave the
+        ''' form without one (Close then skips FormClosing); such a change waits until it has shown.
+        ''' </summary>
+        Public Shadows Property ShowInTaskbar As Boolean
+            Get
+                Return If(taskbarPending, MyBase.ShowInTaskbar)
+            End Get
+            Set(value As Boolean)
+                If loading Then taskbarPending = value Else MyBase.ShowInTaskbar = value
+            End Set
+        End Property
+
+        Protected Overrides Sub OnShown(e As EventArgs)
+            If taskbarPending.HasValue Then MyBase.ShowInTaskbar = taskbarPending.Value
+            taskbarPending = Nothing
+            MyBase.OnShown(e)
         End Sub
 
         ''' <summary>Keeps the strip docked first, above whatever fills the rest.</summary>
