@@ -1237,7 +1237,6 @@ Partial Class Home
         '
         'HbtnAktivace
         '
-        Me.HbtnAktivace.Enabled = ComponentFactory.Krypton.Toolkit.ButtonEnabled.[False]
         Me.HbtnAktivace.Image = CType(resources.GetObject("HbtnAktivace.Image"), System.Drawing.Image)
         Me.HbtnAktivace.Style = ComponentFactory.Krypton.Toolkit.PaletteButtonStyle.ButtonCustom2
         Me.HbtnAktivace.Text = "Aktivace"
@@ -1246,7 +1245,6 @@ Partial Class Home
         '
         'HbtnAktualizace
         '
-        Me.HbtnAktualizace.Enabled = ComponentFactory.Krypton.Toolkit.ButtonEnabled.[False]
         Me.HbtnAktualizace.Image = CType(resources.GetObject("HbtnAktualizace.Image"), System.Drawing.Image)
         Me.HbtnAktualizace.Style = ComponentFactory.Krypton.Toolkit.PaletteButtonStyle.ButtonCustom2
         Me.HbtnAktualizace.Text = "Aktualizace"

@@ -275,8 +275,9 @@ Namespace ComponentFactory.Krypton.Toolkit
             AddHandler Button.Click, Sub() PerformClick()
         End Sub
 
-        ''' <summary>Opens the button's context menu where it has one, then raises Click.</summary>
+        ''' <summary>Opens the button's context menu where it has one, then raises Click; a disabled button does nothing.</summary>
         Public Sub PerformClick()
+            If _enabled = ButtonEnabled.False Then Return
             If KryptonContextMenu IsNot Nothing Then KryptonContextMenu.Show(Button, New Point(0, Button.Height))
             RaiseEvent Click(Me, EventArgs.Empty)
         End Sub
