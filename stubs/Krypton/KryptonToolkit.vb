@@ -220,12 +220,13 @@ Namespace ComponentFactory.Krypton.Toolkit
             End Set
         End Property
 
+        ''' <summary>The same value as Text.</summary>
         Public Property Heading As String
             Get
-                Return textTarget.Text
+                Return Text
             End Get
             Set(value As String)
-                textTarget.Text = value
+                Text = value
             End Set
         End Property
 
