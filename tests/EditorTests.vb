@@ -39,11 +39,12 @@ Public Class EditorTests
         home.HbtnUložit.PerformClick()
         Assert.That(Dialogs.Seen, Has.One.StartsWith("Název upomínky je příliž krátký"))
         Assert.That(Data.Ini("data.ini").GetSectionNames(), Iz.Empty)
-        home.tbEditNázev.Text = "Abcd"
-        home.tbeditvytvořeno.Text = "-?-"
-        Dialogs.Answer("OK")
-        home.HbtnUložit.PerformClick()
-        Assert.That(Section("Abcd", "Create"), Iz.EqualTo(Den(0)))
+        For Each name In {"Abcd", "Efgh"}
+            home.tbEditNázev.Text = name
+            Dialogs.Answer("OK")
+            home.HbtnUložit.PerformClick()
+            Assert.That(Section(name, "Create"), Iz.EqualTo(Den(0)), "each new reminder gets today as created")
+        Next
         Assert.That(home.gp001.Tag, Iz.EqualTo("Abcd"), "the board is rebuilt")
     End Sub
 

@@ -206,7 +206,7 @@ Partial Public Class Home
                 tbEditPopis.Text = ""
                 tbEditPlán.Value = Today
                 tbEditPriorita.Text = "Nezadáno"
-                tbeditvytvořeno.Text = ""
+                tbeditvytvořeno.Text = "-?-"
                 tbEditStav.Text = "Nezadáno"
                 ' "Saved" marks that no reminder is loaded, so the next save under a new name
                 ' is treated as a new reminder, not a rename.
@@ -275,7 +275,7 @@ Partial Public Class Home
             tbEditPopis.Text = ""
             tbEditPlán.Value = Today
             tbEditPriorita.Text = "Nezadáno"
-            tbeditvytvořeno.Text = ""
+            tbeditvytvořeno.Text = "-?-"
             tbEditStav.Text = "Nezadáno"
             lblEditLast.Text = "Saved"
             HbtnUložit.Style = PaletteButtonStyle.Inherit
@@ -308,7 +308,7 @@ Partial Public Class Home
             tbEditPopis.Text = ""
             tbEditPlán.Value = Today
             tbEditPriorita.Text = "Nezadáno"
-            tbeditvytvořeno.Text = ""
+            tbeditvytvořeno.Text = "-?-"
             tbEditStav.Text = "Nezadáno"
             lblEditLast.Text = "Saved"
             HbtnUložit.Style = PaletteButtonStyle.Inherit
