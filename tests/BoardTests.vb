@@ -37,7 +37,7 @@ Public Class BoardTests
         Assert.That(Shown(home), Iz.EqualTo({"Nájem", "Dárky", "Zubař"}))
         Assert.That(home.Panel1.Controls.Find("iko_dnes1", False), Has.Length.EqualTo(1))
         Data.Ini("data.ini").DeleteSection("Nájem")
-        home.ButtonSpecHeaderGroup4.PerformClick()
+        Click(home.ButtonSpecHeaderGroup4)
         Assert.That(Shown(home), Iz.EqualTo({"Dárky", "Zubař"}))
         Assert.That(home.KryptonHeaderGroup1.ValuesSecondary.Heading, Iz.EqualTo("Počet aktivních upomínek: 2"))
     End Sub

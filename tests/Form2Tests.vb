@@ -26,7 +26,7 @@ Public Class Form2Tests
                                       form2.chbOnTop.Checked = True
                                       form2.chbRozšířeníUAC.Checked = True
                                       form2.chStartup.Checked = True
-                                      form2.HbtnUložitRozšíření.PerformClick()
+                                      Click(form2.HbtnUložitRozšíření)
                                       f.Close()
                                   End Sub)
         Choose(home, home.cmiRozšířeníNaPlochu)
@@ -39,7 +39,7 @@ Public Class Form2Tests
                                       Dim form2 As Gold_RemindBoard.form2 = f
                                       Assert.That(form2.chStartup.Checked, "the start is read back from the Run key")
                                       form2.chStartup.Checked = False
-                                      form2.HbtnUložitRozšíření.PerformClick()
+                                      Click(form2.HbtnUložitRozšíření)
                                       f.Close()
                                   End Sub)
         Choose(home, home.cmiRozšířeníNaPlochu)
@@ -54,12 +54,12 @@ Public Class Form2Tests
         Dim started As Boolean
         Dialogs.OnDialog("form2", Sub(f)
                                       Dim form2 As Gold_RemindBoard.form2 = f
-                                      form2.btnAktOnline.PerformClick()
+                                      Click(form2.btnAktOnline)
                                       started = StartedAndEnded("RemindBoard_GG.exe", before)
                                       IO.File.Move(widget, widget & ".bak")
                                       Try
                                           Dialogs.Answer("OK")
-                                          form2.btnAktOnline.PerformClick()
+                                          Click(form2.btnAktOnline)
                                       Finally
                                           IO.File.Move(widget & ".bak", widget)
                                       End Try
@@ -79,7 +79,7 @@ Public Class Form2Tests
                                       Assert.That(form2.bgSlot2.Size, Iz.EqualTo(form2.bgSlot2.MaximumSize))
                                       form2.rbIko4.Checked = True
                                       form2.chbOddělovač.Checked = False
-                                      form2.ButtonSpecHeaderGroup5.PerformClick()
+                                      Click(form2.ButtonSpecHeaderGroup5)
                                       f.Close()
                                   End Sub)
         Choose(home, home.cmiZvýrazněníUpomínek)
@@ -96,19 +96,19 @@ Public Class Form2Tests
                                       Assert.That(form2.bgSlot3.Size, Iz.EqualTo(form2.bgSlot3.MaximumSize))
                                       Dialogs.Answer("OK", "OK")
                                       form2.tbJméno.Text = "Al"
-                                      form2.KryptonButton1.PerformClick()
+                                      Click(form2.KryptonButton1)
                                       form2.KryptonComboBox1.Text = ""
-                                      form2.ButtonSpecAny1.PerformClick()
+                                      Click(form2.ButtonSpecAny1)
                                       form2.KryptonComboBox1.Text = "Adam 1224"
-                                      form2.ButtonSpecAny1.PerformClick()
+                                      Click(form2.ButtonSpecAny1)
                                       Assert.That(form2.tbJméno.Text & form2.tbDate.Value.ToString("ddMM") & form2.rbSva.Checked, Iz.EqualTo("Adam2412True"))
-                                      form2.KryptonButton1.PerformClick()
+                                      Click(form2.KryptonButton1)
                                       form2.lbSvátky.SelectedIndex = 0
                                       Assert.That(form2.tbJméno.Text & form2.rbOst.Checked, Iz.EqualTo("Nový rokTrue"))
-                                      form2.KryptonButton2.PerformClick()
+                                      Click(form2.KryptonButton2)
                                       f.Close()
                                   End Sub)
-        home.ButtonSpecHeaderGroup5.PerformClick()
+        Click(home.ButtonSpecHeaderGroup5)
         Assert.That(Dialogs.Seen, Iz.EqualTo({"Jméno je příliš krátké", "Nejprve vyhledejte jméno ze seznamu"}))
         Assert.That(IO.File.ReadAllText(IO.Path.Combine(Data.UserFolder, "dataS.ini")).Trim(), Iz.EqualTo("[SN]" & Environment.NewLine & "no0=1224 S Adam"))
     End Sub

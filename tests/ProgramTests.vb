@@ -24,11 +24,12 @@ Public Class ProgramTests
             MyProject.Forms.ProgramForm = Nothing
         Next
         ExpectSection("Aktivace")
-        home.HbtnAktivace.PerformClick()
+        Assert.That(WaitFor(Function() home.KryptonGroup1.Visible), "the notice with ""Zdarma aktivovat"" shows")
+        Click(home.KryptonButton4)
         MyProject.Forms.ProgramForm = Nothing
         ExpectSection("Aktivace")
-        Assert.That(WaitFor(Function() home.KryptonGroup1.Visible), "the notice with ""Zdarma aktivovat"" shows")
-        home.KryptonButton4.PerformClick()
+        EndCountdown(home)
+        Click(home.HbtnAktivace)
         Assert.That(Dialogs.Seen, Iz.EqualTo({"Aktivace", "Aktualizace", "Možnosti okna", "O programu", "Aktivace", "Aktivace"}))
     End Sub
 
@@ -54,7 +55,7 @@ Public Class ProgramTests
         Assert.That(home.HbtnAktualNelze.Visible And Not home.HbtnAktualizace.Visible)
         Assert.That(MyProject.Forms.ProgramForm.lblNejnovějšíVerze.Text, Iz.EqualTo("Nejnovější verze: 0.01"))
         Dialogs.Answer("Ne")
-        home.HbtnAktualNelze.PerformClick()
+        Click(home.HbtnAktualNelze)
         Assert.That(Dialogs.Seen, Has.One.StartsWith("Nepodařilo se zkontrolovat aktualizaci."))
     End Sub
 
@@ -65,7 +66,7 @@ Public Class ProgramTests
             Assert.That(home.HbtnAktualizace.Visible And Not home.HbtnAktualNelze.Visible)
             Assert.That(MyProject.Forms.ProgramForm.lblNejnovějšíVerze.Text, Iz.EqualTo("Nejnovější verze: 2.4"))
             Dialogs.Answer("Ne")
-            home.HbtnAktualizace.PerformClick()
+            Click(home.HbtnAktualizace)
             Assert.That(Dialogs.Seen, Iz.EqualTo({"Novější verze je k dispozici. Chcete ji stáhnout?"}))
         Finally
             server.Stop()
@@ -93,7 +94,7 @@ Public Class ProgramTests
                                             program.chbHideToSysTray.Checked = True
                                             program.cbStyl.Text = "2007 Silver"
                                             Dialogs.Answer("OK")
-                                            program.HbtnUložitMožnosti.PerformClick()
+                                            Click(program.HbtnUložitMožnosti)
                                             f.Close()
                                         End Sub)
         Choose(home, home.cmiMožnostiOkna)
@@ -111,7 +112,7 @@ Public Class ProgramTests
                                             Dim program As Gold_RemindBoard.ProgramForm = f
                                             program.tbKlíč.Text = "1111-2222-3333-4444"
                                             Dialogs.Answer("OK")
-                                            program.btnAktivaceOffline.PerformClick()
+                                            Click(program.btnAktivaceOffline)
                                             Assert.That(program.lblAktivováno.Visible, Iz.False)
                                             f.Close()
                                         End Sub)

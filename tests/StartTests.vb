@@ -3,11 +3,10 @@ Public Class StartTests
     Inherits WindowTest
 
     <Test> Public Sub HomeOpensAsSetIniSays()
-        Data.SetIni("[General]" & vbCrLf & "LocX=120" & vbCrLf & "LocY=60" & vbCrLf & "SizX=900" & vbCrLf & "SizY=560" & vbCrLf & "Opac=80" & vbCrLf & "OnTop=True" & vbCrLf & "OnTask=False")
+        Data.SetIni("[General]" & vbCrLf & "LocX=120" & vbCrLf & "LocY=60" & vbCrLf & "SizX=5000" & vbCrLf & "SizY=5000" & vbCrLf & "Opac=80" & vbCrLf & "OnTop=True" & vbCrLf & "OnTask=False")
         Dim home = StartHome()
         Assert.That(home.Location, Iz.EqualTo(New Point(120, 60)))
-        Assert.That(home.Width, Iz.EqualTo(900))
-        Assert.That(home.Height, Iz.EqualTo(560).Within(12), "the window manager's frame may take a few pixels")
+        Assert.That(home.Size, Iz.EqualTo(home.MaximumSize), "the saved size, within the limits of the window")
         Assert.That(home.Opacity, Iz.EqualTo(0.8).Within(0.01))
         Assert.That(home.TopMost, Iz.True)
         Assert.That(home.ShowInTaskbar, Iz.False)

@@ -88,7 +88,7 @@ Public Module Dialogs
 
     Private Function ClickButton(ByVal f As Form, ByVal text As String) As Boolean
         Dim button As Button = FindButton(f, text)
-        If button Is Nothing Then Return False
+        If button Is Nothing OrElse Not Reachable(button) Then Return False
         answers.Dequeue()
         Seen.Add(TextsOf(f).Trim())
         button.PerformClick()
@@ -145,10 +145,58 @@ Public Module Dialogs
         Return condition()
     End Function
 
-    ''' <summary>Clicks a control as the mouse does.</summary>
+    ''' <summary>Clicks a control as the mouse does, once a user can see it and reach its centre.</summary>
     Public Sub Click(ByVal control As Control)
+        Assert.That(WaitFor(Function() Reachable(control)), control.Name & " '" & control.Text & "' is seen and reached at its centre")
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
     End Sub
+
+    Public Sub Click(ByVal spec As ComponentFactory.Krypton.Toolkit.ButtonSpec)
+        Click(spec.Button)
+    End Sub
+
+    <Runtime.InteropServices.DllImport("libX11")> Private Function XOpenDisplay(ByVal name As IntPtr) As IntPtr
+    End Function
+    <Runtime.InteropServices.DllImport("libX11")> Private Function XDefaultRootWindow(ByVal display As IntPtr) As IntPtr
+    End Function
+    <Runtime.InteropServices.DllImport("libX11")> Private Function XTranslateCoordinates(ByVal display As IntPtr, ByVal source As IntPtr, ByVal target As IntPtr, ByVal x As Integer, ByVal y As Integer, ByRef targetX As Integer, ByRef targetY As Integer, ByRef child As IntPtr) As Boolean
+    End Function
+    Private ReadOnly display As IntPtr = XOpenDisplay(IntPtr.Zero)
+
+    ''' <summary>The control whose window the X server shows at a point of the screen, above all others.</summary>
+    Private Function ShownAt(ByVal point As Point) As Control
+        Dim root As IntPtr = XDefaultRootWindow(display), window As IntPtr = root, child As IntPtr, x, y As Integer
+        While XTranslateCoordinates(display, root, window, point.X, point.Y, x, y, child) AndAlso child <> IntPtr.Zero
+            window = child
+        End While
+        Return Control.FromChildHandle(window)
+    End Function
+
+    ''' <summary>The points of a control (its centre if none is named) are its own on the screen, and it shows more than one colour.</summary>
+    Public Function Reachable(ByVal control As Control, ByVal ParamArray points As Point()) As Boolean
+        If Not control.Visible Then Return False
+        Dim area As Rectangle = control.RectangleToScreen(control.ClientRectangle)
+        If points.Length = 0 Then points = {New Point(area.Width \ 2, area.Height \ 2)}
+        For Each p In points
+            Dim under As Control = ShownAt(area.Location + CType(p, Size))
+            If under Is Nothing OrElse Not (under Is control OrElse control.Contains(under)) Then Return False
+        Next
+        Using picture As New Bitmap(area.Width, area.Height), g As Graphics = Graphics.FromImage(picture)
+            g.CopyFromScreen(area.Location, Point.Empty, area.Size)
+            For x = 0 To area.Width - 1
+                For y = 0 To area.Height - 1
+                    If picture.GetPixel(x, y) <> picture.GetPixel(0, 0) Then Return True
+                Next
+            Next
+        End Using
+        Return False
+    End Function
+
+    ''' <summary>The whole control is seen: its corners too are its own.</summary>
+    Public Function Whole(ByVal control As Control) As Boolean
+        Dim w As Integer = control.ClientSize.Width - 2, h As Integer = control.ClientSize.Height - 2
+        Return Reachable(control, New Point(1, 1), New Point(w, 1), New Point(1, h), New Point(w, h))
+    End Function
 End Module
 
 ''' <summary>Each test starts Home or Form1 on files of its own and closes every window after it.</summary>
@@ -178,7 +226,7 @@ Public MustInherit Class WindowTest
 
     ''' <summary>Chooses an item of Home's menu as a user does: the menu button, then the item.</summary>
     Protected Sub Choose(ByVal home As Gold_RemindBoard.Home, ByVal item As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem)
-        home.ButtonSpecs(0).PerformClick()
+        Click(home.ButtonSpecs(0))
         Dim strip As ContextMenuStrip = home.myGoldKontextMenu.Strip
         Dim entry = strip.Items.OfType(Of ToolStripMenuItem).First(Function(i) i.Text = item.Text)
         strip.Close()

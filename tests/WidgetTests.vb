@@ -26,6 +26,9 @@ Public Class WidgetTests
         Assert.That(headers.Select(Function(h) h.Text), Iz.EqualTo({"1 Nízká", "2 Normální", "3 Vysoká", "4 Nejvyšší", "5 Žádná"}))
         Assert.That(headers.Select(Function(h) h.StateCommon.Back.Color2), Iz.EqualTo({Color.FromArgb(198, 218, 255), Color.FromArgb(199, 189, 255), Color.FromArgb(225, 176, 255), Color.FromArgb(255, 166, 255), Color.FromArgb(209, 246, 255)}))
         Assert.That(widget.KryptonHeader6.Visible, "more than five: ""Další upomínky""")
+        For Each header In headers.Append(widget.KryptonHeader6)
+            Assert.That(WaitFor(Function() Whole(header)), header.Text & " is seen whole")
+        Next
         Assert.That(widget.MaximumSize.Height, Iz.EqualTo(252))
 
         Today("1 Nízká", "6 -")
@@ -64,13 +67,14 @@ Public Class WidgetTests
     End Sub
 
     <Test> Public Sub OpensTheMainProgramOrTheUACOneAndShowsAFailure()
+        Today("1 Nízká", "2 Normální", "3 Vysoká", "4 Nejvyšší", "5 Žádná", "6 -")
         Dim widget = StartWidget()
         Dim before = Processes("Gold! RemindBoard.exe")
-        widget.ButtonSpecAny6.PerformClick()
+        Click(widget.ButtonSpecAny6)
         Assert.That(StartedAndEnded("Gold! RemindBoard.exe", before), "Další upomínky starts the main program")
         Data.SetIni("[GeneralGG]" & vbCrLf & "UAC=True")
         Dialogs.Answer("OK")
-        widget.ButtonSpecs(0).PerformClick()
+        Click(widget.ButtonSpecs(0))
         Dim strip = widget.KryptonContextMenu1.Strip
         strip.Close()
         strip.Items.OfType(Of ToolStripMenuItem).First(Function(i) i.Text = "Spustit Gold! RemindBoard").PerformClick()
@@ -81,7 +85,7 @@ Public Class WidgetTests
         Dim widget = StartWidget()
         widget.Location = New Point(333, 222)
         widget.Width = 200
-        widget.ButtonSpecs(0).PerformClick()
+        Click(widget.ButtonSpecs(0))
         Dim strip = widget.KryptonContextMenu1.Strip
         strip.Close()
         strip.Items.OfType(Of ToolStripMenuItem).First(Function(i) i.Text = "Ukončit rozšíření").PerformClick()

@@ -340,6 +340,7 @@ Namespace ComponentFactory.Krypton.Toolkit
             Set(value As ButtonEnabled)
                 _enabled = value
                 Button.Enabled = value <> ButtonEnabled.False
+                ShowText()
             End Set
         End Property
 
@@ -355,6 +356,8 @@ Namespace ComponentFactory.Krypton.Toolkit
             End Select
             Dim shown As String = (_text & " " & _extraText).Trim()
             Button.Text = If(shown <> "" OrElse Button.Image IsNot Nothing, shown, sign)
+            ' A button with a picture alone shows its outline, so that it is found whatever the picture.
+            Button.FlatAppearance.BorderSize = If(Button.Text = "" AndAlso _enabled <> ButtonEnabled.False, 1, 0)
         End Sub
     End Class
 
@@ -401,16 +404,97 @@ Namespace ComponentFactory.Krypton.Toolkit
 #End Region
 
 #Region "Forms and containers"
-    ''' <summary>A Form whose ButtonSpecs stand in a strip along its top.</summary>
+    Friend Module Scaling
+        ''' <summary>
+        ''' Scales a control's MinimumSize and MaximumSize with the rest of it, as Windows Forms does
+        ''' and Mono does not: what lies inside its edge grows by the factor.
+        ''' </summary>
+        Friend Sub ScaleWithLimits(control As Control, factor As SizeF, scaleRest As Action)
+            Dim edge As Size = control.Size - control.ClientSize
+            Dim min As Size = control.MinimumSize, max As Size = control.MaximumSize
+            control.MinimumSize = Size.Empty
+            control.MaximumSize = Size.Empty
+            scaleRest()
+            control.MaximumSize = Scaled(max, factor, edge)
+            control.MinimumSize = Scaled(min, factor, edge)
+        End Sub
+
+        Private Function Scaled(limit As Size, factor As SizeF, edge As Size) As Size
+            Return New Size(If(limit.Width = 0, 0, CInt(Math.Round((limit.Width - edge.Width) * factor.Width)) + edge.Width),
+                            If(limit.Height = 0, 0, CInt(Math.Round((limit.Height - edge.Height) * factor.Height)) + edge.Height))
+        End Function
+    End Module
+
+    ''' <summary>
+    ''' A Form whose ButtonSpecs stand in a strip along its top. Krypton draws them in its own
+    ''' caption, so the window is made taller by the strip: the sizes that the code sets and reads
+    ''' are those of the window without it.
+    ''' </summary>
     Public Class KryptonForm
         Inherits Form
-        Private ReadOnly strip As New ButtonStrip(DockStyle.Top)
+        Private WithEvents strip As New ButtonStrip(DockStyle.Top)
         Public ReadOnly Property ButtonSpecs As ButtonSpecCollection(Of ButtonSpecAny)
         Public Property AllowButtonSpecToolTips As Boolean
+        ''' <summary>The strip's height that the window has been made taller by.</summary>
+        Private stripAdded As Integer
 
         Public Sub New()
             ButtonSpecs = New ButtonSpecCollection(Of ButtonSpecAny)(strip)
             Controls.Add(strip)
+        End Sub
+
+        Private Shared Function Taller(size As Size, by As Integer) As Size
+            Return If(size.Height = 0, size, New Size(size.Width, size.Height + by))
+        End Function
+
+        Public Shadows Property Size As Size
+            Get
+                Return Taller(MyBase.Size, -stripAdded)
+            End Get
+            Set(value As Size)
+                MyBase.Size = Taller(value, stripAdded)
+            End Set
+        End Property
+
+        Public Shadows Property ClientSize As Size
+            Get
+                Return Taller(MyBase.ClientSize, -stripAdded)
+            End Get
+            Set(value As Size)
+                MyBase.ClientSize = Taller(value, stripAdded)
+            End Set
+        End Property
+
+        Public Shadows Property MinimumSize As Size
+            Get
+                Return Taller(MyBase.MinimumSize, -stripAdded)
+            End Get
+            Set(value As Size)
+                MyBase.MinimumSize = Taller(value, stripAdded)
+            End Set
+        End Property
+
+        Public Shadows Property MaximumSize As Size
+            Get
+                Return Taller(MyBase.MaximumSize, -stripAdded)
+            End Get
+            Set(value As Size)
+                MyBase.MaximumSize = Taller(value, stripAdded)
+            End Set
+        End Property
+
+        ''' <summary>The window grows or shrinks with its strip, its limits first where they would stop it.</summary>
+        Private Sub strip_SizeChanged(sender As Object, e As EventArgs) Handles strip.SizeChanged
+            Dim by As Integer = strip.Height - stripAdded
+            If by = 0 Then Return
+            stripAdded = strip.Height
+            If by > 0 Then MyBase.MaximumSize = Taller(MyBase.MaximumSize, by) Else MyBase.MinimumSize = Taller(MyBase.MinimumSize, by)
+            MyBase.ClientSize = Taller(MyBase.ClientSize, by)
+            If by > 0 Then MyBase.MinimumSize = Taller(MyBase.MinimumSize, by) Else MyBase.MaximumSize = Taller(MyBase.MaximumSize, by)
+        End Sub
+
+        Protected Overrides Sub ScaleControl(factor As SizeF, specified As BoundsSpecified)
+            ScaleWithLimits(Me, factor, Sub() MyBase.ScaleControl(factor, specified))
         End Sub
 
         ''' <summary>
@@ -445,6 +529,24 @@ Namespace ComponentFactory.Krypton.Toolkit
             If taskbarPending.HasValue Then MyBase.ShowInTaskbar = taskbarPending.Value
             taskbarPending = Nothing
             MyBase.OnShown(e)
+        End Sub
+
+        ''' <summary>
+        ''' Mono makes the child windows anew in the reverse of their order (after a ShowInTaskbar
+        ''' change, say); once they are made, they are stacked as the Controls collections say.
+        ''' </summary>
+        Protected Overrides Sub OnHandleCreated(e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            If RecreatingHandle Then BeginInvoke(New Action(Of Control)(AddressOf Restack), Me)
+        End Sub
+
+        Private Shared Sub Restack(parent As Control)
+            Dim children(parent.Controls.Count - 1) As Control
+            parent.Controls.CopyTo(children, 0)
+            For i As Integer = children.Length - 1 To 0 Step -1
+                children(i).BringToFront()
+                Restack(children(i))
+            Next
         End Sub
 
         ''' <summary>Keeps the strip docked first, above whatever fills the rest.</summary>
@@ -527,6 +629,14 @@ Namespace ComponentFactory.Krypton.Toolkit
             AddHandler description.Click, Sub(s, e) OnClick(e)
         End Sub
 
+        ''' <summary>
+        ''' A header keeps the height it is designed with, as Krypton draws it in its palette's font
+        ''' whatever the form's; only its width follows the form's font.
+        ''' </summary>
+        Protected Overrides Sub ScaleControl(factor As SizeF, specified As BoundsSpecified)
+            MyBase.ScaleControl(New SizeF(factor.Width, 1), specified)
+        End Sub
+
         Private Sub ShowImage(image As Image)
             heading.Image = image
             heading.Padding = New Padding(If(image Is Nothing, 0, image.Width + 4), 0, 0, 0)
@@ -573,6 +683,10 @@ Namespace ComponentFactory.Krypton.Toolkit
                 Return primary.Values
             End Get
         End Property
+
+        Protected Overrides Sub ScaleControl(factor As SizeF, specified As BoundsSpecified)
+            ScaleWithLimits(Me, factor, Sub() MyBase.ScaleControl(factor, specified))
+        End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
@@ -768,7 +882,8 @@ Namespace ComponentFactory.Krypton.Toolkit
     ''' <summary>The dialog window that message boxes and task dialogs share: texts on top, buttons below.</summary>
     Friend Class DialogWindow
         Inherits Form
-        Friend ReadOnly Buttons As New FlowLayoutPanel With {.Dock = DockStyle.Bottom, .AutoSize = True, .FlowDirection = FlowDirection.RightToLeft, .Padding = New Padding(6)}
+        Friend ReadOnly Buttons As New FlowLayoutPanel With {.Dock = DockStyle.Bottom, .AutoSize = True, .WrapContents = False, .FlowDirection = FlowDirection.RightToLeft, .Padding = New Padding(6)}
+        Private ReadOnly body As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoSize = True, .FlowDirection = FlowDirection.TopDown, .Padding = New Padding(12)}
 
         Public Sub New(caption As String, ParamArray texts As String())
             Text = caption
@@ -777,15 +892,18 @@ Namespace ComponentFactory.Krypton.Toolkit
             MinimizeBox = False
             MaximizeBox = False
             ShowInTaskbar = False
-            AutoSize = True
-            AutoSizeMode = AutoSizeMode.GrowAndShrink
-            MinimumSize = New Size(300, 0)
-            Dim body As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoSize = True, .FlowDirection = FlowDirection.TopDown, .Padding = New Padding(12)}
             For Each line In texts
                 If Not String.IsNullOrEmpty(line) Then body.Controls.Add(New Label With {.Text = line, .AutoSize = True, .MaximumSize = New Size(420, 0)})
             Next
             Controls.Add(body)
             Controls.Add(Buttons)
+        End Sub
+
+        ''' <summary>The window takes the size of its texts and of the row of all its buttons, 300 wide at the least.</summary>
+        Protected Overrides Sub OnLoad(e As EventArgs)
+            Dim texts As Size = body.GetPreferredSize(Size.Empty), row As Size = Buttons.GetPreferredSize(Size.Empty)
+            ClientSize = New Size(Math.Max(300, Math.Max(texts.Width, row.Width)), texts.Height + row.Height)
+            MyBase.OnLoad(e)
         End Sub
 
         Friend Function AddButton(text As String, result As DialogResult) As Button
