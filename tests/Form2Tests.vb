@@ -55,7 +55,7 @@ Public Class Form2Tests
         Dialogs.OnDialog("form2", Sub(f)
                                       Dim form2 As Gold_RemindBoard.form2 = f
                                       Click(form2.btnAktOnline)
-                                      started = StartedAndEnded("RemindBoard_GG.exe", before)
+                                      started = StartedAndRunning("RemindBoard_GG.exe", before)
                                       IO.File.Move(widget, widget & ".bak")
                                       Try
                                           Dialogs.Answer("OK")

@@ -248,15 +248,19 @@ Public MustInherit Class WindowTest
         Return found
     End Function
 
-    ''' <summary>Waits for a new process of the program, ends it and says whether one started.</summary>
-    Protected Function StartedAndEnded(ByVal program As String, ByVal before As List(Of Integer)) As Boolean
+    ''' <summary>Waits for a new process of the program, ends it and says whether it started and still ran seconds later (not ended, no zombie).</summary>
+    Protected Function StartedAndRunning(ByVal program As String, ByVal before As List(Of Integer)) As Boolean
         Dim started As Integer = 0
         WaitFor(Function()
                     started = Processes(program).Except(before).FirstOrDefault()
                     Return started <> 0
                 End Function)
-        If started <> 0 Then Process.GetProcessById(started).Kill()
-        Return started <> 0
+        If started = 0 Then Return False
+        Pump(3000)
+        Dim status As String = "/proc/" & started & "/status"
+        Dim running As Boolean = IO.File.Exists(status) AndAlso Not IO.File.ReadAllText(status).Contains("State:" & vbTab & "Z")
+        If running Then Process.GetProcessById(started).Kill()
+        Return running
     End Function
 
     ''' <summary>Lets the not-activated countdown run out fast, as it does after 60 s.</summary>

@@ -71,7 +71,7 @@ Public Class WidgetTests
         Dim widget = StartWidget()
         Dim before = Processes("Gold! RemindBoard.exe")
         Click(widget.ButtonSpecAny6)
-        Assert.That(StartedAndEnded("Gold! RemindBoard.exe", before), "Další upomínky starts the main program")
+        Assert.That(StartedAndRunning("Gold! RemindBoard.exe", before), "Další upomínky starts the main program")
         Data.SetIni("[GeneralGG]" & vbCrLf & "UAC=True")
         Dialogs.Answer("OK")
         Click(widget.ButtonSpecs(0))
