@@ -11,7 +11,7 @@ Public Class Form2Tests
 
     <TearDown> Public Sub RemoveRunValues()
         For Each name In {"Run", "Run-"}
-            RunKey(name).DeleteValue("Gold! RemindBoard", False)
+            RunKey(name)?.DeleteValue("Gold! RemindBoard", False)
         Next
     End Sub
 
@@ -35,16 +35,24 @@ Public Class Form2Tests
         Assert.That(RunKey("Run").GetValue("Gold! RemindBoard"), Iz.EqualTo(home.apppath & "Gold! RemindBoard_GG.exe"))
 
         MyProject.Forms.form2 = Nothing
+        Registry.LocalMachine.DeleteSubKey("Software\Microsoft\Windows\CurrentVersion\Run-", False)
+        Dim offThenOn As New List(Of Object)
         Dialogs.OnDialog("form2", Sub(f)
                                       Dim form2 As Gold_RemindBoard.form2 = f
                                       Assert.That(form2.chStartup.Checked, "the start is read back from the Run key")
+                                      Assert.That(form2.HbtnUložitRozšíření.Visible, Iz.False, "loading is no change to save")
                                       form2.chStartup.Checked = False
+                                      Click(form2.HbtnUložitRozšíření)
+                                      offThenOn.Add(RunKey("Run").GetValue("Gold! RemindBoard"))
+                                      offThenOn.Add(RunKey("Run-")?.GetValue("Gold! RemindBoard"))
+                                      form2.chStartup.Checked = True
                                       Click(form2.HbtnUložitRozšíření)
                                       f.Close()
                                   End Sub)
         Choose(home, home.cmiRozšířeníNaPlochu)
-        Assert.That(RunKey("Run").GetValue("Gold! RemindBoard"), Iz.Null)
-        Assert.That(RunKey("Run-").GetValue("Gold! RemindBoard"), Iz.EqualTo(home.apppath & "Gold! RemindBoard_GG.exe"))
+        Assert.That(Dialogs.Seen, Iz.Empty)
+        Assert.That(offThenOn, Iz.EqualTo({Nothing, home.apppath & "Gold! RemindBoard_GG.exe"}), "off: moved from Run to Run-, which is made")
+        Assert.That(RunKey("Run").GetValue("Gold! RemindBoard"), Iz.EqualTo(home.apppath & "Gold! RemindBoard_GG.exe"), "on again in the same window")
     End Sub
 
     <Test> Public Sub StartsTheWidgetOrSaysItCannot()

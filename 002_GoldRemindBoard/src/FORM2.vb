@@ -57,19 +57,13 @@ Public Class form2
         'oddělovač
         chbOddělovač.Checked = ini.ReadString("General", "Sep", "True")
 
-        ' Setting the checkboxes and radio buttons above raises their CheckedChanged handlers,
-        ' which show the save buttons. They are hidden again here so that loading does not count
-        ' as an unsaved change.
-        ButtonSpecHeaderGroup5.Visible = False
-        HbtnUložitRozšíření.Visible = False
-
 
         Dim value As String
         Try
-            ' The value is looked up under HKLM Run and opened for writing. A missing value yields
-            ' "nothing", which fails FileExists. A missing key or denied access throws, and the
-            ' catch leaves the box unchecked.
-            value = CStr(My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True).GetValue("Gold! RemindBoard", "nothing"))
+            ' The value is looked up under HKLM Run, opened for reading only. A missing value yields
+            ' "nothing", which fails FileExists. A missing key throws, and the catch leaves the box
+            ' unchecked.
+            value = CStr(My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run").GetValue("Gold! RemindBoard", "nothing"))
             If My.Computer.FileSystem.FileExists(value) = True Then
                 chStartup.Checked = 1
                 KryptonLabel2.Text = "True"
@@ -80,6 +74,12 @@ Public Class form2
         Catch ex As Exception
             chStartup.Checked = 0
         End Try
+
+        ' Setting the checkboxes and radio buttons above raises their CheckedChanged handlers,
+        ' which show the save buttons. They are hidden again here so that loading does not count
+        ' as an unsaved change.
+        ButtonSpecHeaderGroup5.Visible = False
+        HbtnUložitRozšíření.Visible = False
 
         LoadSvátky()
 
@@ -193,8 +193,9 @@ Public Class form2
 
     Private Sub ButtonSpecHeaderGroup5_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HbtnUložitRozšíření.Click
         ' Only a change against the loaded state touches the registry. Enabling writes the value
-        ' to Run and removes it from "Run-", and disabling does the reverse. On failure the
-        ' checkbox is set back.
+        ' to Run and removes it from "Run-" (made if missing), and disabling does the reverse. The
+        ' stored state then follows, so a later change in the same window saves too. On failure
+        ' the checkbox is set back.
         If chStartup.Checked = True And KryptonLabel2.Text = "False" Then
             Try
                 My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True).SetValue("Gold! RemindBoard", My.Application.Info.DirectoryPath & "\Gold! RemindBoard_GG.exe")
@@ -202,6 +203,7 @@ Public Class form2
                     My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run-", True).DeleteValue("Gold! RemindBoard")
                 Catch ex As Exception
                 End Try
+                KryptonLabel2.Text = "True"
             Catch ex As Exception
                 KryptonMessageBox.Show("Nepodařilo se přidat automatické spouštění rozšíření při startu počítače." & vbCrLf & "Spusťte program jako správce a akci opakujte", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
                 chStartup.Checked = False
@@ -209,11 +211,12 @@ Public Class form2
 
         ElseIf chStartup.Checked = False And KryptonLabel2.Text = "True" Then
             Try
-                My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run-", True).SetValue("Gold! RemindBoard", My.Application.Info.DirectoryPath & "\Gold! RemindBoard_GG.exe")
+                My.Computer.Registry.LocalMachine.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Run-").SetValue("Gold! RemindBoard", My.Application.Info.DirectoryPath & "\Gold! RemindBoard_GG.exe")
                 Try
                     My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True).DeleteValue("Gold! RemindBoard")
                 Catch ex As Exception
                 End Try
+                KryptonLabel2.Text = "False"
             Catch ex As Exception
                 KryptonMessageBox.Show("Nepodařilo se odebrat automatické spouštění rozšíření při startu počítače." & vbCrLf & "Spusťte program jako správce a akci opakujte", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
                 chStartup.Checked = True
