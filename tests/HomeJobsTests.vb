@@ -24,6 +24,20 @@ Public Class HomeJobsTests
         Assert.That(home.lblSvNázev.Text.Trim(), Iz.AnyOf("Výročí", "Eva"), "before the first one comes the last")
     End Sub
 
+    <Test> Public Sub TwentyNinthFebruaryIsShownInEveryYear()
+        Data.Names("[SN]" & vbCrLf & "no0=0101 O Nový rok" & vbCrLf & "no1=0229 N Horymír")
+        Dim home = StartHome()
+        For i = 1 To 3
+            If home.lblSvNázev.Text = "Nový rok " Then Exit For
+            Click(home.KryptonButton2)
+        Next
+        Click(home.KryptonButton2)
+        ' Day 60 of the year: 29 February, or 1 March in a year without it.
+        Dim dny As Integer = 60 - Today.DayOfYear
+        If dny < 0 Then dny += 365
+        Assert.That(home.lblSvNázev.Text & home.KryptonLabel12.Text & home.lblSvaDny.Text, Iz.EqualTo("Horymír 29.02." & dny))
+    End Sub
+
     <Test> Public Sub NoNameDaysShowDashes()
         Dim home = StartHome()
         Assert.That(home.KryptonLabel12.Text & home.lblSvNázev.Text & home.lblSvaDny.Text, Iz.EqualTo("_._.--"))

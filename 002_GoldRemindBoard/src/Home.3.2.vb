@@ -19,9 +19,9 @@ Partial Public Class Home
             End If
 
             'rozsvítit/zhasnout upomínku
-            ' CDate reads the "dd.mm." label plus the current year, so this depends on the current
-            ' culture accepting day-first dotted dates.
-            tempDate.Value = CDate(KryptonLabel12.Text & Now.Year)
+            ' The day and month of the "dd.mm." label in the current year. DateSerial carries a day
+            ' past the month's end over, so 29 February counts to 1 March in other years.
+            tempDate.Value = DateSerial(Now.Year, KryptonLabel12.Text.Substring(3, 2), KryptonLabel12.Text.Substring(0, 2))
             Me.lblSvaDny.Text = tempDate.Value.DayOfYear - Today.DayOfYear
             If lblSvaDny.Text < 0 Then
                 ' Entries already past this year count toward next year's date: 10 - 360 = -350,
