@@ -347,7 +347,7 @@ Public Class Form1
         ElseIf Styl = "2003 Office" Then
             KryptonPalette1.BasePaletteMode = ComponentFactory.Krypton.Toolkit.PaletteMode.ProfessionalSystem
         ElseIf Styl = "SparkleBlue" Then
-            KryptonPalette1.BasePaletteMode = ComponentFactory.Krypton.Toolkit.PaletteMode.Office2010Black
+            KryptonPalette1.BasePaletteMode = ComponentFactory.Krypton.Toolkit.PaletteMode.SparkleBlue
         ElseIf Styl = "System" Then
             KryptonPalette1.BasePaletteMode = ComponentFactory.Krypton.Toolkit.PaletteMode.Global
         End If
@@ -371,8 +371,7 @@ Public Class Form1
     End Sub
     'Vytvoření upomínek kalendáře
     Public Sub ReminderBoardCreator()
-        ' The list is emptied first, so a failure part way leaves only the sections read before
-        ' it.
+        ' The list is emptied first, so each build lists only the sections stored now.
         templistbox1.Items.Clear()
 
         Dim projde As String() = New String(1) {}
@@ -381,11 +380,11 @@ Public Class Form1
         For i As Integer = 0 To iniRemind.GetSectionNames.Count - 1
             If iniRemind.GetSectionNames.Count = 0 Then Exit Sub
             Try
-                ' A section whose Date does not convert ends the whole build. Later sections are
-                ' not listed and the final refresh is skipped.
+                ' A section whose Date does not convert is skipped; the later sections are still
+                ' listed.
                 temydat = iniRemind.ReadString(iniRemind.GetSectionNames(i), "Date", Nothing)
             Catch ex As Exception
-                Exit Sub
+                Continue For
             End Try
             ' Today has no time part, so only dates stored without a time match.
             If temydat = Today Then

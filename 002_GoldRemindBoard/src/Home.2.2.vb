@@ -56,7 +56,7 @@ Partial Public Class Home
 
             MYjumplist.AddCustomCategories(uložJUmplist)
 
-            Dim web As New WinApi.JumpListLink("http:\\www.remindboard.example", "Navštívit web programu")
+            Dim web As New WinApi.JumpListLink("http://www.remindboard.example", "Navštívit web programu")
             regdatajump.AddJumpListItems(web)
             MYjumplist.AddCustomCategories(regdatajump)
             ' Refresh is what commits the categories built above to the taskbar.
@@ -158,9 +158,9 @@ Partial Public Class Home
     End Sub
     Private Sub ButtonSpecHeaderGroup3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HbtnUložit.Click
         Dim uložit As Boolean = True
-        ' Saving is refused once more than 24 sections exist. This also blocks edits to
+        ' A new reminder is refused once 24 sections exist. More than 24 also blocks edits to
         ' existing reminders.
-        If iniRemind.GetSectionNames.Count > 24 Then
+        If iniRemind.GetSectionNames.Count > 24 Or (iniRemind.GetSectionNames.Count = 24 And lblEditLast.Text = "Saved" And iniRemind.ReadString(tbEditNázev.Text, "Create", "není") = "není") Then
             KryptonMessageBox.Show("24 upomínek je aktivních, další není možné uložit", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
         Else
             ' "není" is the default used to detect whether a section with the target name

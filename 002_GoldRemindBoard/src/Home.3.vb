@@ -16,8 +16,9 @@ Partial Public Class Home
                 netverze = LineInput(1)
                 FileClose(1)
             Catch ex As Exception
+                FileClose(1)
                 netverze = "0.01"
-                HbtnAktualNelze.Visible = True
+                Invoke(Sub() HbtnAktualNelze.Visible = True)
             End Try
         Catch ex As Exception
             netverze = "0.01"
@@ -101,7 +102,7 @@ Partial Public Class Home
     Private Sub HbtnAktualNelze_Click(sender As Object, e As EventArgs) Handles HbtnAktualNelze.Click
         If KryptonMessageBox.Show("Nepodařilo se zkontrolovat aktualizaci." & vbNewLine & "Chcete přejít na web a ověřit aktuálnost tohoto programu?", Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
             Try
-                System.Diagnostics.Process.Start("http:\\remindboard.example")
+                System.Diagnostics.Process.Start("http://remindboard.example")
             Catch ex As Exception
             End Try
         End If

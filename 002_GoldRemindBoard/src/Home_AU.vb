@@ -65,7 +65,7 @@ Partial Public Class Home
             Case "2003 Office"
                 KryptonPalette1.BasePaletteMode = PaletteMode.ProfessionalSystem
             Case "SparkleBlue"
-                KryptonPalette1.BasePaletteMode = PaletteMode.Office2010Black
+                KryptonPalette1.BasePaletteMode = PaletteMode.SparkleBlue
             Case "System"
                 KryptonPalette1.BasePaletteMode = PaletteMode.Global
         End Select
