@@ -61,6 +61,13 @@ Public Class HomeJobsTests
         Assert.That(home.niNotify.Visible Or Not home.Visible, Iz.False)
     End Sub
 
+    <Test> Public Sub HelpKeepsHomeOpenWhereNoBrowserStarts()
+        Dim home = StartHome()
+        EndCountdown(home)
+        Click(home.ButtonSpecAny2)
+        Assert.That(home.Visible And Dialogs.Seen.Count = 0)
+    End Sub
+
     <Test> Public Sub ClosingSavesTheWindowBounds()
         Dim home = StartHome()
         EndCountdown(home)

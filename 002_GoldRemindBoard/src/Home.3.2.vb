@@ -86,7 +86,10 @@ Partial Public Class Home
     End Sub
 
     Private Sub ButtonSpecAny2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSpecAny2.Click
-        System.Diagnostics.Process.Start("http://help.example/onlinehelp/grb23.html")
+        Try
+            System.Diagnostics.Process.Start("http://help.example/onlinehelp/grb23.html")
+        Catch ex As Exception
+        End Try
     End Sub
 
     Private Sub tempOdložení_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tempOdložení.TextChanged
