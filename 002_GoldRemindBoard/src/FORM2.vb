@@ -7,7 +7,7 @@ Public Class form2
     Dim loadFinish As Boolean = False
     Dim InternCommand As String
 #Region "Nastavení vzhledu"
-    Private Sub ProgramForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         PozavíráníHeaderů()
         ' Home.InternCommand chooses which section opens expanded. "O programu" opens the same
         ' section as "Rozšíření".
@@ -123,7 +123,7 @@ Public Class form2
         End If
     End Sub
 
-    Private Sub ButtonSpecHeaderGroup1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hbtnSlot1.Click
+    Private Sub hbtnSlot1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hbtnSlot1.Click
         If hbtnSlot1.Type = PaletteButtonSpecStyle.RibbonExpand Then
             bgSlot1.Size = bgSlot1.MaximumSize
             hbtnSlot1.Type = PaletteButtonSpecStyle.RibbonMinimize
@@ -133,7 +133,7 @@ Public Class form2
         End If
         AutoScrollBar()
     End Sub
-    Private Sub ButtonSpecHeaderGroup2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hbtnSlot2.Click
+    Private Sub hbtnSlot2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hbtnSlot2.Click
         If hbtnSlot2.Type = PaletteButtonSpecStyle.RibbonExpand Then
             bgSlot2.Size = bgSlot2.MaximumSize
             hbtnSlot2.Type = PaletteButtonSpecStyle.RibbonMinimize
@@ -143,7 +143,7 @@ Public Class form2
         End If
         AutoScrollBar()
     End Sub
-    Private Sub ButtonSpecHeaderGroup5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hbtnSlot3.Click
+    Private Sub hbtnSlot3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hbtnSlot3.Click
         If hbtnSlot3.Type = PaletteButtonSpecStyle.RibbonExpand Then
             bgSlot3.Size = bgSlot3.MaximumSize
             hbtnSlot3.Type = PaletteButtonSpecStyle.RibbonMinimize
@@ -153,7 +153,7 @@ Public Class form2
         End If
         AutoScrollBar()
     End Sub
-    Private Sub bgbtnText_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hbtnSlot5.Click
+    Private Sub hbtnSlot5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hbtnSlot5.Click
         If hbtnSlot5.Type = PaletteButtonSpecStyle.RibbonExpand Then
             bgSlot5.Size = bgSlot4.MaximumSize
             hbtnSlot5.Type = PaletteButtonSpecStyle.RibbonMinimize
@@ -163,7 +163,7 @@ Public Class form2
         End If
         AutoScrollBar()
     End Sub
-    Private Sub bgbtnNastavení_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hbtnSlot4.Click
+    Private Sub hbtnSlot4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hbtnSlot4.Click
         If hbtnSlot4.Type = PaletteButtonSpecStyle.RibbonExpand Then
             bgSlot4.Size = bgSlot4.MaximumSize
             hbtnSlot4.Type = PaletteButtonSpecStyle.RibbonMinimize
@@ -191,7 +191,7 @@ Public Class form2
     End Sub
 
 
-    Private Sub ButtonSpecHeaderGroup5_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HbtnUložitRozšíření.Click
+    Private Sub HbtnUložitRozšíření_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HbtnUložitRozšíření.Click
         ' Only a change against the loaded state touches the registry. Enabling writes the value
         ' to Run and removes it from "Run-" (made if missing), and disabling does the reverse. The
         ' stored state then follows, so a later change in the same window saves too. On failure
@@ -245,7 +245,7 @@ Public Class form2
         HbtnUložitRozšíření.Visible = True
     End Sub
 
-    Private Sub ButtonSpecHeaderGroup5_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSpecHeaderGroup5.Click
+    Private Sub ButtonSpecHeaderGroup5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSpecHeaderGroup5.Click
         If rbIko1.Checked = True Then
             ini.Write("General", "Ico", "no1")
         ElseIf rbIko2.Checked = True Then
@@ -404,7 +404,7 @@ Public Class form2
     End Sub
 
 
-    Private Sub KryptonCheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chbRozšířeníUAC.CheckedChanged
+    Private Sub chbRozšířeníUAC_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chbRozšířeníUAC.CheckedChanged
         HbtnUložitRozšíření.Visible = True
     End Sub
 

@@ -156,7 +156,7 @@ Partial Public Class Home
     Private Sub lblUpomínka_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles lblUpomínka.Paint
 
     End Sub
-    Private Sub ButtonSpecHeaderGroup3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HbtnUložit.Click
+    Private Sub HbtnUložit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HbtnUložit.Click
         Dim uložit As Boolean = True
         ' A new reminder is refused once 24 sections exist. More than 24 also blocks edits to
         ' existing reminders.
@@ -317,7 +317,7 @@ Partial Public Class Home
         End If
     End Sub
 #End Region
-    Private Sub ButtonSpecHeaderGroup3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSpecHeaderGroup3.Click
+    Private Sub ButtonSpecHeaderGroup3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSpecHeaderGroup3.Click
         If iniRemind.ReadString(lblUpomínka.Text, "Label", "y76i") = "y76i" Then
             KryptonMessageBox.Show("Nejprve vyberte upomínku, kterou chcete smazat", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
         Else
@@ -348,7 +348,7 @@ Partial Public Class Home
         Me.Close()
     End Sub
 
-    Private Sub raldaTroKontextMenu_Opening(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles myGoldKontextMenu.Opening
+    Private Sub myGoldKontextMenu_Opening(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles myGoldKontextMenu.Opening
     End Sub
 
     Private Sub cmiRozšířeníNaPlochu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmiRozšířeníNaPlochu.Click
@@ -381,7 +381,7 @@ Partial Public Class Home
     End Sub
 
 
-    Private Sub KryptonContextMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmiZvýrazněníUpomínek.Click
+    Private Sub cmiZvýrazněníUpomínek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmiZvýrazněníUpomínek.Click
         InternCommand = "Zvýraznit"
         myGoldMenuButton.Checked = ButtonCheckState.Checked
         Form2.ShowDialog()

@@ -8,7 +8,7 @@ Partial Public Class Home
     ''' Minimizing raises Deactivate, so this handler runs on every minimize as well as on ordinary
     ''' focus loss.
     ''' </summary>
-    Private Sub Form1_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Deactivate
+    Private Sub Home_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Deactivate
         ' The HideToSysTray setting is read as text and converted to Boolean.
         ' The hide only happens while the window is minimized and the HideToSysTray setting is
         ' true, so losing focus to another window never hides it. CBool accepts "True" or "False"

@@ -4,7 +4,7 @@ Imports ComponentFactory.Krypton.Toolkit
 Partial Public Class Home
     Inherits KryptonForm
 
-    Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Home_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' Closing is refused while the not-activated button is visible. Nothing is saved in that
         ' case.
         If HbtnNeaktivováno.Visible Then
@@ -32,7 +32,7 @@ Partial Public Class Home
         ini.Write("General", "SizX", Me.Size.Width)
         ini.Write("General", "SizY", Me.Size.Height)
     End Sub
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Home_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Without saved values the window opens at 150,150.
         Me.Location = New Point(ini.ReadInteger("General", "LocX", 150), ini.ReadInteger("General", "LocY", 150))
         ' The check only uses the working area's width and height measured from the origin. With a
