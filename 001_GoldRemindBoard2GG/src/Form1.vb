@@ -5,7 +5,7 @@ Public Class Form1
     ''' <summary>
     ''' Holds the last write time of data.ini seen at the last rebuild.
     ''' </summary>
-    Dim filesize As Date
+    Dim posledníZápis As Date
     Dim zobrazeno As Integer
 
     'Ini o upomínkách
@@ -22,12 +22,12 @@ Public Class Form1
         Dim text As String
 
         'Nový den? - Provést znova seznam upomínek?
-        If tempdate <> Today Or filesize <> My.Computer.FileSystem.GetFileInfo(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\data.ini").LastWriteTime Then
+        If tempdate <> Today Or posledníZápis <> My.Computer.FileSystem.GetFileInfo(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\data.ini").LastWriteTime Then
             ' Both values are stored before the rebuild because ReminderBoardCreator calls this
             ' handler again. Stored first, that nested call takes the Else branch instead of
             ' rebuilding again.
             tempdate = Today
-            filesize = My.Computer.FileSystem.GetFileInfo(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\data.ini").LastWriteTime
+            posledníZápis = My.Computer.FileSystem.GetFileInfo(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\data.ini").LastWriteTime
             ReminderBoardCreator()
         Else
             ' templistbox1 is sorted, so the five headers show today's section names
@@ -230,7 +230,7 @@ Public Class Form1
         Me.MinimumSize = New Size(120, Me.MaximumSize.Height)
 
         'Zobrazit svátek
-        Dim maple As New ListBox
+        Dim svátky As New ListBox
         Dim dateday As String
         ' dateday becomes "MMDD" with zero padding, so 5 March gives "0305".
         dateday = Today.Month
@@ -246,39 +246,39 @@ Public Class Form1
             dateday = dateday & Today.Day
         End If
 
-        maple.Items.Add(dateday)
+        svátky.Items.Add(dateday)
 
-        Dim [iS] As Integer
+        Dim i As Integer
         ' Keys are read as no0, no1, … up to no999 and reading stops at the first missing one.
         ' Numbering in dataS.ini must therefore be unbroken from no0.
-        For [iS] = 0 To 999
+        For i = 0 To 999
             Try
-                text = iniS.ReadString("SN", "no" & [iS].ToString, "EscapeFromThis")
+                text = iniS.ReadString("SN", "no" & i.ToString, "EscapeFromThis")
                 If text = "EscapeFromThis" Then
                     Exit For
                 Else
-                    maple.Items.Add(text)
+                    svátky.Items.Add(text)
                 End If
             Catch ex As Exception
                 Exit For
             End Try
         Next
 
-        maple.Sorted = True
+        svátky.Sorted = True
 
         Dim volano As Boolean = False
-        For [iS] = 0 To maple.Items.Count - 1
+        For i = 0 To svátky.Items.Count - 1
             ' If there are no entries at all, reading index 0 after the removal throws. The catch
             ' leaves the heading unchanged, and volano still ends the loop.
             Try
-                ' maple is sorted and holds today's key "MMDD" among the entries. After the key is
+                ' svátky is sorted and holds today's key "MMDD" among the entries. After the key is
                 ' removed, the item now at its index is the first entry dated today or later.
-                If maple.Items([iS]) = dateday Then
-                    maple.Items.RemoveAt([iS])
+                If svátky.Items(i) = dateday Then
+                    svátky.Items.RemoveAt(i)
                     ' When today's key sorted last, the next entry wraps to the first of the year.
                     ' volano then ends the loop after this pass.
-                    If [iS] = maple.Items.Count Then
-                        [iS] = 0
+                    If i = svátky.Items.Count Then
+                        i = 0
                         volano = True
                     End If
                     ' The heading alternates on every tick (5000 ms) between the reminder title
@@ -288,10 +288,10 @@ Public Class Form1
                         ' Entry layout is characters 0-1 month, 2-3 day, 5 the kind, and the name
                         ' from 7. With month "03" and day "15" this gives "15.03. má " followed by
                         ' the name.
-                        KryptonHeader8.Text = maple.Items([iS]).ToString.Substring(2, 2) & "." & maple.Items([iS]).ToString.Substring(0, 2) & ". má " & maple.Items([iS]).ToString.Remove(0, 7)
-                        If maple.Items([iS]).ToString.Substring(5, 1) = "N" Then
+                        KryptonHeader8.Text = svátky.Items(i).ToString.Substring(2, 2) & "." & svátky.Items(i).ToString.Substring(0, 2) & ". má " & svátky.Items(i).ToString.Remove(0, 7)
+                        If svátky.Items(i).ToString.Substring(5, 1) = "N" Then
                             KryptonHeader8.Text = KryptonHeader8.Text & " narozeniny"
-                        ElseIf maple.Items([iS]).ToString.Substring(5, 1) = "S" Then
+                        ElseIf svátky.Items(i).ToString.Substring(5, 1) = "S" Then
                             KryptonHeader8.Text = KryptonHeader8.Text & " svátek"
                         Else
                             ' For an unknown kind, " má" at index 6 is dropped, so "15.03. má X"
@@ -364,7 +364,7 @@ Public Class Form1
         tempdate = Today
         ' tempdate is still unset when ReminderBoardCreator runs above, so its nested tick
         ' rebuilds once more. These lines store the values again afterwards.
-        filesize = My.Computer.FileSystem.GetFileInfo(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\data.ini").LastWriteTime
+        posledníZápis = My.Computer.FileSystem.GetFileInfo(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\data.ini").LastWriteTime
 
         Timer1_Tick(Nothing, Nothing)
 
@@ -374,29 +374,29 @@ Public Class Form1
         ' The list is emptied first, so each build lists only the sections stored now.
         templistbox1.Items.Clear()
 
-        Dim projde As String() = New String(1) {}
-        Dim temydat As Date
+        Dim měsícDen As String() = New String(1) {}
+        Dim datum As Date
 
         For i As Integer = 0 To iniRemind.GetSectionNames.Count - 1
             If iniRemind.GetSectionNames.Count = 0 Then Exit Sub
             Try
                 ' A section whose Date does not convert is skipped; the later sections are still
                 ' listed.
-                temydat = iniRemind.ReadString(iniRemind.GetSectionNames(i), "Date", Nothing)
+                datum = iniRemind.ReadString(iniRemind.GetSectionNames(i), "Date", Nothing)
             Catch ex As Exception
                 Continue For
             End Try
             ' Today has no time part, so only dates stored without a time match.
-            If temydat = Today Then
-                If temydat.Month < 10 Then
-                    projde(0) = "0" & temydat.Month
+            If datum = Today Then
+                If datum.Month < 10 Then
+                    měsícDen(0) = "0" & datum.Month
                 Else
-                    projde(0) = temydat.Month
+                    měsícDen(0) = datum.Month
                 End If
-                If temydat.Day < 10 Then
-                    projde(1) = "0" & temydat.Day
+                If datum.Day < 10 Then
+                    měsícDen(1) = "0" & datum.Day
                 Else
-                    projde(1) = temydat.Day
+                    měsícDen(1) = datum.Day
                 End If
 
                 templistbox1.Items.Add(iniRemind.GetSectionNames(i))
@@ -450,9 +450,9 @@ Public Class Form1
     End Sub
 
     Private Sub timLoadSvátky_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timLoadSvátky.Tick
-        Dim maple As New ListBox
-        maple.Sorted = True
-        maple.Items.Clear()
+        Dim svátky As New ListBox
+        svátky.Sorted = True
+        svátky.Items.Clear()
 
         Dim dateday As String
         dateday = Today.Month
@@ -468,16 +468,16 @@ Public Class Form1
             dateday = dateday & Today.Day
         End If
 
-        maple.Items.Add(dateday)
-        Dim ini As Integer
+        svátky.Items.Add(dateday)
+        Dim i As Integer
         Dim text As String
-        For ini = 0 To 999
+        For i = 0 To 999
             Try
-                text = iniS.ReadString("SN", "no" & ini.ToString, "EscapeFromThis")
+                text = iniS.ReadString("SN", "no" & i.ToString, "EscapeFromThis")
                 If text = "EscapeFromThis" Then
                     Exit For
                 Else
-                    maple.Items.Add(text)
+                    svátky.Items.Add(text)
                 End If
             Catch ex As Exception
                 Exit For
@@ -486,11 +486,11 @@ Public Class Form1
         Next
         Dim mazat As Integer
 
-        For ini = 0 To maple.Items.Count - 1
-            If maple.Items(ini) = dateday Then
-                mazat = ini
-                maple.Items.RemoveAt(ini)
-                MsgBox(maple.Items(ini))
+        For i = 0 To svátky.Items.Count - 1
+            If svátky.Items(i) = dateday Then
+                mazat = i
+                svátky.Items.RemoveAt(i)
+                MsgBox(svátky.Items(i))
                 Exit For
             End If
         Next

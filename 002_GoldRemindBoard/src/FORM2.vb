@@ -112,9 +112,9 @@ Public Class form2
     ''' gives 244 + 173 + 395 = 812, which switches to the maximum size with AutoScroll.
     ''' </summary>
     Sub AutoScrollBar()
-        Dim sUpInfo As Integer
-        sUpInfo = bgSlot1.Height + bgSlot2.Height + bgSlot3.Height
-        If sUpInfo > Me.Size.Height - 50 Then
+        Dim výškaSekcí As Integer
+        výškaSekcí = bgSlot1.Height + bgSlot2.Height + bgSlot3.Height
+        If výškaSekcí > Me.Size.Height - 50 Then
             Me.Size = Me.MaximumSize
             FlowLayoutPanel1.AutoScroll = True
         Else

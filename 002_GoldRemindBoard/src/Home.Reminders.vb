@@ -4,7 +4,7 @@ Imports ComponentFactory.Krypton.Toolkit
 Partial Public Class Home
     Inherits KryptonForm
 
-#Region "Jump Linsty"
+#Region "Jump listy"
     ''' <summary>
     ''' Rebuilds the taskbar jump list from scratch: an optional favourite-note category, then
     ''' "Úkoly", then "Online". The three categories appear in the order they are added.
@@ -17,23 +17,23 @@ Partial Public Class Home
             ' Cleared first so repeated calls do not stack duplicate tasks.
             MYjumplist.ClearAllUserTasks()
 
-            Dim uložJUmplist As New WinApi.JumpListCustomCategory("Úkoly")
-            Dim regdatajump As New WinApi.JumpListCustomCategory("Online")
-            Dim mostsendjumplist As New WinApi.JumpListCustomCategory("Nejoblíbenější poznámka")
+            Dim kategorieÚkoly As New WinApi.JumpListCustomCategory("Úkoly")
+            Dim kategorieOnline As New WinApi.JumpListCustomCategory("Online")
+            Dim kategorieOblíbená As New WinApi.JumpListCustomCategory("Nejoblíbenější poznámka")
 
 
             ' The favourite shortcut is added only when a name is set and the stored path
             ' points to an existing file. Otherwise its category is never added, so no empty
             ' heading shows.
             If ini.ReadString("JumpList", "Item1Name", "") <> "" And My.Computer.FileSystem.FileExists(ini.ReadString("JumpList", "Item1Path", "")) Then
-                Dim postalJump As New WinApi.JumpListLink(System.Reflection.Assembly.GetExecutingAssembly().Location, Me.Text)
-                postalJump.Title = ini.ReadString("JumpList", "Item1Name", "")
+                Dim oblíbenáPoznámka As New WinApi.JumpListLink(System.Reflection.Assembly.GetExecutingAssembly().Location, Me.Text)
+                oblíbenáPoznámka.Title = ini.ReadString("JumpList", "Item1Name", "")
                 ' Wrapped in quotes so a path containing spaces reaches the program as a
                 ' single argument.
-                postalJump.Arguments = """" & ini.ReadString("JumpList", "Item1Path", "") & """"
+                oblíbenáPoznámka.Arguments = """" & ini.ReadString("JumpList", "Item1Path", "") & """"
 
-                mostsendjumplist.AddJumpListItems(postalJump)
-                MYjumplist.AddCustomCategories(mostsendjumplist)
+                kategorieOblíbená.AddJumpListItems(oblíbenáPoznámka)
+                MYjumplist.AddCustomCategories(kategorieOblíbená)
             End If
 
             Dim aktivujProgram As New WinApi.JumpListLink(System.Reflection.Assembly.GetExecutingAssembly().Location, Me.Text)
@@ -42,23 +42,23 @@ Partial Public Class Home
             ' argument. The same holds for "backup" and "manager" below, so renaming one
             ' changes what that shortcut passes.
             aktivujProgram.Arguments = "actme"
-            uložJUmplist.AddJumpListItems(aktivujProgram)
+            kategorieÚkoly.AddJumpListItems(aktivujProgram)
 
             Dim záloha As New WinApi.JumpListLink(System.Reflection.Assembly.GetExecutingAssembly().Location, Me.Text)
             záloha.Title = "Zálohování poznámek"
             záloha.Arguments = "backup"
-            uložJUmplist.AddJumpListItems(záloha)
+            kategorieÚkoly.AddJumpListItems(záloha)
 
             Dim manager As New WinApi.JumpListLink(System.Reflection.Assembly.GetExecutingAssembly().Location, Me.Text)
             manager.Title = "Manažer poznámek"
             manager.Arguments = "manager"
-            uložJUmplist.AddJumpListItems(manager)
+            kategorieÚkoly.AddJumpListItems(manager)
 
-            MYjumplist.AddCustomCategories(uložJUmplist)
+            MYjumplist.AddCustomCategories(kategorieÚkoly)
 
             Dim web As New WinApi.JumpListLink("http://www.remindboard.example", "Navštívit web programu")
-            regdatajump.AddJumpListItems(web)
-            MYjumplist.AddCustomCategories(regdatajump)
+            kategorieOnline.AddJumpListItems(web)
+            MYjumplist.AddCustomCategories(kategorieOnline)
             ' Refresh is what commits the categories built above to the taskbar.
             MYjumplist.Refresh()
         Catch ex As Exception : End Try
