@@ -1,4 +1,4 @@
-''' <summary>H2: the board of active reminders, and picking one.</summary>
+''' <summary>The board of active reminders, and picking one.</summary>
 Public Class BoardTests
     Inherits WindowTest
 

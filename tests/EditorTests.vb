@@ -1,4 +1,4 @@
-''' <summary>H3 editor, H4 delete and H5 postpone, through Home's own buttons.</summary>
+''' <summary>The editor, deleting and postponing, through Home's own buttons.</summary>
 Public Class EditorTests
     Inherits WindowTest
 

@@ -1,7 +1,7 @@
 Imports Gold_RemindBoard.My
 Imports Microsoft.Win32
 
-''' <summary>H7: the settings dialog form2, opened from Home's menu and its "Nastavení" button.</summary>
+''' <summary>The settings dialog form2, opened from Home's menu and its "Nastavení" button.</summary>
 Public Class Form2Tests
     Inherits WindowTest
 

@@ -1,4 +1,4 @@
-''' <summary>H6 name days, H11 tray, H12 bounds on close, H14 help.</summary>
+''' <summary>Name days, the tray, the bounds saved on close, help.</summary>
 Public Class HomeJobsTests
     Inherits WindowTest
 

@@ -1,6 +1,6 @@
 Imports Gold_RemindBoard.My
 
-''' <summary>H8 ProgramForm, H9 activation check, H10 update check, H13 jump list.</summary>
+''' <summary>ProgramForm, the activation check, the update check, the jump list.</summary>
 Public Class ProgramTests
     Inherits WindowTest
 

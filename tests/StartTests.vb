@@ -1,4 +1,4 @@
-''' <summary>H1 and W1: each program opens where and as set.ini says.</summary>
+''' <summary>Each program opens where and as set.ini says.</summary>
 Public Class StartTests
     Inherits WindowTest
 

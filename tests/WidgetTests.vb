@@ -1,6 +1,6 @@
 Imports Gold_RemindBoard_2_GG.My
 
-''' <summary>W2 to W5: the desktop widget Form1.</summary>
+''' <summary>The desktop widget Form1.</summary>
 Public Class WidgetTests
     Inherits WindowTest
 
