@@ -162,8 +162,8 @@ Partial Public Class Home
             Dim název As String = templistbox1.Items(i).ToString.Remove(0, 9)
             panel.Tag = název
             panel.BackgroundImage = Nothing
-            Dim lblNázev As New ComponentFactory.Krypton.Toolkit.KryptonLabel With {.Dock = DockStyle.Fill, .AutoSize = False, .Text = název, .TextAlign = ContentAlignment.MiddleLeft, .ImageAlign = ContentAlignment.MiddleLeft, .BackColor = Color.Transparent}
-            Dim lblDatum As New ComponentFactory.Krypton.Toolkit.KryptonLabel With {.Dock = DockStyle.Right, .AutoSize = False, .Width = 90, .TextAlign = ContentAlignment.MiddleRight, .BackColor = Color.Transparent}
+            Dim lblNázev As New KryptonLabel With {.Dock = DockStyle.Fill, .AutoSize = False, .Text = název, .TextAlign = ContentAlignment.MiddleLeft, .ImageAlign = ContentAlignment.MiddleLeft, .BackColor = Color.Transparent}
+            Dim lblDatum As New KryptonLabel With {.Dock = DockStyle.Right, .AutoSize = False, .Width = 90, .TextAlign = ContentAlignment.MiddleRight, .BackColor = Color.Transparent}
             If název = "" Then
                 'Oddělovač s dnešním datem
                 lblDatum.Text = Today.ToShortDateString

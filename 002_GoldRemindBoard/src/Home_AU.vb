@@ -78,7 +78,7 @@ Partial Public Class Home
             End If
         Next
         CommandInputArg = msg
-        HbtnUložit.Style = ComponentFactory.Krypton.Toolkit.PaletteButtonStyle.Inherit
+        HbtnUložit.Style = PaletteButtonStyle.Inherit
         
         ' The holiday list loads right away instead of waiting for the first timer tick. The
         ' handler gets Nothing for both arguments, so it must not use sender or e.
