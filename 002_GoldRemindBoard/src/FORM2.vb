@@ -63,7 +63,7 @@ Public Class form2
             ' The value is looked up under HKLM Run, opened for reading only. A missing value yields
             ' "nothing", which fails FileExists. A missing key throws, and the catch leaves the box
             ' unchecked.
-            value = CStr(My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run").GetValue("Gold! RemindBoard", "nothing"))
+            value = My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run").GetValue("Gold! RemindBoard", "nothing")
             If My.Computer.FileSystem.FileExists(value) = True Then
                 chStartup.Checked = 1
                 KryptonLabel2.Text = "True"
@@ -226,7 +226,7 @@ Public Class form2
 
         ' Load reads these keys as strings converted to Boolean or Integer, so the stored text
         ' must stay convertible.
-        ini.Write("GeneralGG", "Opac", CStr(tbPrůhlednost.Value))
+        ini.Write("GeneralGG", "Opac", tbPrůhlednost.Value)
         ini.Write("GeneralGG", "OnTop", chbOnTop.Checked)
         ini.Write("GeneralGG", "OnTask", chbOnTask.Checked)
         ini.Write("GeneralGG", "UAC", chbRozšířeníUAC.Checked)

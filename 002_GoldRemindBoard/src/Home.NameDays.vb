@@ -7,14 +7,14 @@ Partial Public Class Home
         Try
             ' Each entry string holds the month in chars 0-1, the day in chars 2-3, a type letter
             ' at index 5, and the name from index 7 on.
-            lblSvNázev.Text = Me.lbSvátky.Items.Item(CInt(Me.KryptonNumericUpDown2.Value)).ToString.Remove(0, 7) & " "
-            KryptonLabel12.Text = Me.lbSvátky.Items.Item(CInt(Me.KryptonNumericUpDown2.Value)).ToString.Substring(2, 2) & "." & Me.lbSvátky.Items.Item(CInt(Me.KryptonNumericUpDown2.Value)).ToString.Substring(0, 2) & "."
+            lblSvNázev.Text = Me.lbSvátky.Items.Item(Me.KryptonNumericUpDown2.Value).ToString.Remove(0, 7) & " "
+            KryptonLabel12.Text = Me.lbSvátky.Items.Item(Me.KryptonNumericUpDown2.Value).ToString.Substring(2, 2) & "." & Me.lbSvátky.Items.Item(Me.KryptonNumericUpDown2.Value).ToString.Substring(0, 2) & "."
 
-            If Me.lbSvátky.Items.Item(CInt(Me.KryptonNumericUpDown2.Value)).ToString.Substring(5, 1) = "S" Then
+            If Me.lbSvátky.Items.Item(Me.KryptonNumericUpDown2.Value).ToString.Substring(5, 1) = "S" Then
                 lblSvTyp.Text = "Sv."
-            ElseIf Me.lbSvátky.Items.Item(CInt(Me.KryptonNumericUpDown2.Value)).ToString.Substring(5, 1) = "N" Then
+            ElseIf Me.lbSvátky.Items.Item(Me.KryptonNumericUpDown2.Value).ToString.Substring(5, 1) = "N" Then
                 lblSvTyp.Text = "Nar."
-            ElseIf Me.lbSvátky.Items.Item(CInt(Me.KryptonNumericUpDown2.Value)).ToString.Substring(5, 1) = "O" Then
+            ElseIf Me.lbSvátky.Items.Item(Me.KryptonNumericUpDown2.Value).ToString.Substring(5, 1) = "O" Then
                 lblSvTyp.Text = "-"
             End If
 

@@ -144,7 +144,7 @@ Partial Public Class Home
         For Each název As String In iniRemind.GetSectionNames
             Dim datum As Date = Date.MaxValue
             Try
-                datum = CDate(iniRemind.ReadString(název, "Date", ""))
+                datum = iniRemind.ReadString(název, "Date", "")
             Catch ex As Exception
             End Try
             templistbox1.Items.Add(datum.ToString("yyyyMMdd") & " " & název)

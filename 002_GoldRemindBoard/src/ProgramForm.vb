@@ -56,7 +56,7 @@ Public Class ProgramForm
     End Sub
 
     Private Sub HbtnUložitMožnosti_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HbtnUložitMožnosti.Click
-        ini.Write("General", "Opac", CStr(tbPrůhlednost.Value))
+        ini.Write("General", "Opac", tbPrůhlednost.Value)
         ini.Write("General", "OnTop", chbOnTop.Checked)
         ini.Write("General", "OnTask", chbOnTask.Checked)
         ini.Write("General", "HideToSysTray", chbHideToSysTray.Checked)
