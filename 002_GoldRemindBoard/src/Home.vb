@@ -148,8 +148,7 @@ Partial Class Home
     ''' InitializeComponent must run before any control field is used. Until then every WithEvents
     ''' control field is Nothing.
     ''' By the time this body runs, the field initializers above have already built the ini readers
-    ''' and the browser. Controls exist only after InitializeComponent, so no control may be touched
-    ''' before that call.
+    ''' and the browser.
     ''' </summary>
     Public Sub New()
         'This call is required by the designer.
@@ -160,8 +159,7 @@ Partial Class Home
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         ' Finally makes the base form dispose its handle and child controls even if disposing the
-        ' component container throws. Try/Finally makes the base class release the window even if
-        ' disposing the components throws.
+        ' component container throws.
         Try
             ' When disposing is False the call comes from the finalizer, and managed objects must
             ' not be touched then. components stays Nothing when the designer adds no non-visual
