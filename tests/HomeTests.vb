@@ -1,5 +1,5 @@
 ''' <summary>Name days, the tray, the bounds saved on close, help.</summary>
-Public Class HomeJobsTests
+Public Class HomeTests
     Inherits WindowTest
 
     Private Shared Function Klíč(ByVal offset As Integer) As String
